@@ -20,34 +20,34 @@ Partial Public Class Form1
            "#" & DIM_OPTION_ED_dialogtext_converted & _
            "#" & "1" & _
            "#" & DIM_OPTION_ED_antwort_1_farbe & _
-           "#" & DIM_OPTION_ED_antwort_1_sub & _
-           "#" & DIM_OPTION_ED_antwort_1 & _
+           "#" & DIM_OPTION_ED_antwort_1_ziellabel & _
+           "#" & DIM_OPTION_ED_antwort_1_anzeigetext & _
            "#" & "2" & _
            "#" & DIM_OPTION_ED_antwort_2_farbe & _
-           "#" & DIM_OPTION_ED_antwort_2_sub & _
-           "#" & DIM_OPTION_ED_antwort_2 & _
+           "#" & DIM_OPTION_ED_antwort_2_ziellabel & _
+           "#" & DIM_OPTION_ED_antwort_2_anzeigetext & _
            "#" & "3" & _
            "#" & DIM_OPTION_ED_antwort_3_farbe & _
-           "#" & DIM_OPTION_ED_antwort_3_sub & _
-           "#" & DIM_OPTION_ED_antwort_3 & _
+           "#" & DIM_OPTION_ED_antwort_3_ziellabel & _
+           "#" & DIM_OPTION_ED_antwort_3_anzeigetext & _
            "#" & "4" & _
            "#" & DIM_OPTION_ED_antwort_4_farbe & _
-           "#" & DIM_OPTION_ED_antwort_4_sub & _
-           "#" & DIM_OPTION_ED_antwort_4 & _
+           "#" & DIM_OPTION_ED_antwort_4_ziellabel & _
+           "#" & DIM_OPTION_ED_antwort_4_anzeigetext & _
            ";"
 
 
        Application.DoEvents()
 
        Label27.Text = DIM_OPTION_ED_namensfeld & vbNewLine & DIM_OPTION_ED_dialogtext
-       Label39.Text = DIM_OPTION_ED_antwort_1 & vbNewLine & _
-           DIM_OPTION_ED_antwort_1_sub & vbNewLine & _
-           DIM_OPTION_ED_antwort_2 & vbNewLine & _
-           DIM_OPTION_ED_antwort_2_sub & vbNewLine & _
-           DIM_OPTION_ED_antwort_3 & vbNewLine & _
-           DIM_OPTION_ED_antwort_3_sub & vbNewLine & _
-           DIM_OPTION_ED_antwort_4 & vbNewLine & _
-           DIM_OPTION_ED_antwort_4_sub
+       Label39.Text = DIM_OPTION_ED_antwort_1_anzeigetext & vbNewLine & _
+           DIM_OPTION_ED_antwort_1_ziellabel & vbNewLine & _
+           DIM_OPTION_ED_antwort_2_anzeigetext & vbNewLine & _
+           DIM_OPTION_ED_antwort_2_ziellabel & vbNewLine & _
+           DIM_OPTION_ED_antwort_3_anzeigetext & vbNewLine & _
+           DIM_OPTION_ED_antwort_3_ziellabel & vbNewLine & _
+           DIM_OPTION_ED_antwort_4_anzeigetext & vbNewLine & _
+           DIM_OPTION_ED_antwort_4_ziellabel
 
        TextBox25.Text = DIM_OPTION_ED_namensfeldfarbe
        TextBox26.Text = DIM_OPTION_ED_dialogtextfarbe
@@ -95,49 +95,49 @@ Partial Public Class Form1
    End Sub
 
    Private Sub TextBox7_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox7.KeyUp
-       DIM_OPTION_ED_antwort_1 = TextBox7.Text
+       DIM_OPTION_ED_antwort_1_anzeigetext = TextBox7.Text
        Application.DoEvents()
        R_Option()
    End Sub
 
    Private Sub TextBox32_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox32.KeyUp
-       DIM_OPTION_ED_antwort_1_sub = TextBox32.Text
+       DIM_OPTION_ED_antwort_1_ziellabel = TextBox32.Text
        Application.DoEvents()
        R_Option()
    End Sub
 
    Private Sub TextBox11_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox11.KeyUp
-       DIM_OPTION_ED_antwort_2 = TextBox11.Text
+       DIM_OPTION_ED_antwort_2_anzeigetext = TextBox11.Text
        Application.DoEvents()
        R_Option()
    End Sub
 
    Private Sub TextBox33_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox33.KeyUp
-       DIM_OPTION_ED_antwort_2_sub = TextBox33.Text
+       DIM_OPTION_ED_antwort_2_ziellabel = TextBox33.Text
        Application.DoEvents()
        R_Option()
    End Sub
 
    Private Sub TextBox13_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox13.KeyUp
-       DIM_OPTION_ED_antwort_3 = TextBox13.Text
+       DIM_OPTION_ED_antwort_3_anzeigetext = TextBox13.Text
        Application.DoEvents()
        R_Option()
    End Sub
 
    Private Sub TextBox34_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox34.KeyUp
-       DIM_OPTION_ED_antwort_3_sub = TextBox34.Text
+       DIM_OPTION_ED_antwort_3_ziellabel = TextBox34.Text
        Application.DoEvents()
        R_Option()
    End Sub
 
    Private Sub TextBox15_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox15.KeyUp
-       DIM_OPTION_ED_antwort_4 = TextBox15.Text
+       DIM_OPTION_ED_antwort_4_anzeigetext = TextBox15.Text
        Application.DoEvents()
        R_Option()
    End Sub
 
    Private Sub TextBox35_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox35.KeyUp
-       DIM_OPTION_ED_antwort_4_sub = TextBox35.Text
+       DIM_OPTION_ED_antwort_4_ziellabel = TextBox35.Text
        Application.DoEvents()
        R_Option()
    End Sub

@@ -247,6 +247,12 @@ Partial Public Class Form1
         R_Design()
     End Sub
 
+    Dim DIM_DESIGN_ED_namensfeld As String
+    Dim DIM_DESIGN_ED_dialogfeld As String
+    Dim DIM_DESIGN_ED_nextbutton As String
+    Dim DIM_DESIGN_ED_nextbutton_farbe As String
+    Dim DIM_DESIGN_ED_nextbutton_text As String
+
     ''' <summary>
     ''' The handlers below store "X" when checked and an empty string when unchecked.
     ''' </summary>

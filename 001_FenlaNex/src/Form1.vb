@@ -434,6 +434,7 @@ Partial Public Class Form1
     Dim DIM_OPTION_ED_namensfeld As String
     Dim DIM_OPTION_ED_namensfeldfarbe As Integer = "-16777216"
     Dim DIM_OPTION_ED_dialogtext As String
+    Dim DIM_OPTION_ED_dialogtext_converted As String
     Dim DIM_OPTION_ED_dialogtextfarbe As Integer = "-16777216"
     Dim DIM_OPTION_ED_soundeffekt As String
     Dim DIM_OPTION_ED_hintergrundmusik As String
@@ -444,18 +445,22 @@ Partial Public Class Form1
 
     Dim DIM_OPTION_ED_antwort_1_anzeigetext As String
     Dim DIM_OPTION_ED_antwort_1_ziellabel As String
+    Dim DIM_OPTION_ED_zielsub_1 As String
     Dim DIM_OPTION_ED_antwort_1_farbe As Integer = "-16777216"
 
     Dim DIM_OPTION_ED_antwort_2_anzeigetext As String
     Dim DIM_OPTION_ED_antwort_2_ziellabel As String
+    Dim DIM_OPTION_ED_zielsub_2 As String
     Dim DIM_OPTION_ED_antwort_2_farbe As Integer = "-16777216"
 
     Dim DIM_OPTION_ED_antwort_3_anzeigetext As String
     Dim DIM_OPTION_ED_antwort_3_ziellabel As String
+    Dim DIM_OPTION_ED_zielsub_3 As String
     Dim DIM_OPTION_ED_antwort_3_farbe As Integer = "-16777216"
 
     Dim DIM_OPTION_ED_antwort_4_anzeigetext As String
     Dim DIM_OPTION_ED_antwort_4_ziellabel As String
+    Dim DIM_OPTION_ED_zielsub_4 As String
     Dim DIM_OPTION_ED_antwort_4_farbe As Integer = "-16777216"
     Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
         S_Option()
