@@ -57,7 +57,7 @@ Module Ui
         Next
     End Sub
 
-    Sub Click(target As Control)
+    Sub Click(target As Object)
         Raise(target, "OnClick", EventArgs.Empty)
     End Sub
 
@@ -67,7 +67,7 @@ Module Ui
         Raise(target, "OnKeyUp", New KeyEventArgs(Keys.A))
     End Sub
 
-    Sub Raise(target As Control, method As String, e As EventArgs)
+    Sub Raise(target As Object, method As String, e As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
 

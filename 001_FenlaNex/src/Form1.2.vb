@@ -447,17 +447,17 @@ Partial Public Class Form1
        ' A missing file or empty name only clears the preview image. The file name itself stays in
        ' the Y line.
        Try
-           NamePanel.BackgroundImage = Image.FromFile(RAM_APN & "\image\engine\" & DIM_DESIGN_ED_namensfeld)
+           NamePanel.BackgroundImage = Image.FromFile(RAM_APN & "/image/engine/" & DIM_DESIGN_ED_namensfeld)
        Catch ex As Exception
            NamePanel.BackgroundImage = Nothing
        End Try
        Try
-           DialogPanel.BackgroundImage = Image.FromFile(RAM_APN & "\image\engine\" & DIM_DESIGN_ED_dialogfeld)
+           DialogPanel.BackgroundImage = Image.FromFile(RAM_APN & "/image/engine/" & DIM_DESIGN_ED_dialogfeld)
        Catch ex As Exception
            DialogPanel.BackgroundImage = Nothing
        End Try
        Try
-           NXButton.BackgroundImage = Image.FromFile(RAM_APN & "\image\engine\" & DIM_DESIGN_ED_nextbutton)
+           NXButton.BackgroundImage = Image.FromFile(RAM_APN & "/image/engine/" & DIM_DESIGN_ED_nextbutton)
        Catch ex As Exception
            NXButton.BackgroundImage = Nothing
        End Try
@@ -575,7 +575,7 @@ Partial Public Class Form1
        R_Design()
    End Sub
 
-   Private Sub TextBox38_KeyUp(sender As Object, e As KeyEventArgs)
+   Private Sub TextBox38_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox38.KeyUp
        DIM_DESIGN_ED_Hintergundmusik = TextBox38.Text
        Application.DoEvents()
        R_Design()

@@ -97,9 +97,9 @@ Partial Public Class Form1
                 Application.DoEvents()
                 Try
                     ' The last character of the part before "|" is dropped. For "MyGame |[go]"
-                    ' this gives "Games\MyGame". With no selection, or an empty project part, this
+                    ' this gives "Games/MyGame". With no selection, or an empty project part, this
                     ' throws and the user sees the no-project message.
-                    RAM_APN = "Games\" & RAM_LB2S.Split("|")(0).Substring(0, RAM_LB2S.Split("|")(0).Length - 1)
+                    RAM_APN = "Games/" & RAM_LB2S.Split("|")(0).Substring(0, RAM_LB2S.Split("|")(0).Length - 1)
 
                 Catch ex As Exception
                     MsgBox("Es wurde kein Projekt ausgewählt.")
@@ -144,12 +144,12 @@ Partial Public Class Form1
     ''' starts a new script in ListBox1.
     ''' </summary>
     Private Sub Button12_Click_1(sender As Object, e As EventArgs) Handles Button12.Click
-        ' An empty name or a single space falls back to "Games\Game". Other whitespace-only names
+        ' An empty name or a single space falls back to "Games/Game". Other whitespace-only names
         ' are used as they are.
         If TextBox36.Text = "" Or TextBox36.Text = " " Then
-            RAM_APN = "Games\Game"
+            RAM_APN = "Games/Game"
         Else
-            RAM_APN = "Games\" & TextBox36.Text
+            RAM_APN = "Games/" & TextBox36.Text
 
         End If
         Application.DoEvents()
@@ -175,22 +175,22 @@ Partial Public Class Form1
         ' are silent, and existing files of the same name are overwritten.
         Try
             Dim img As New Bitmap(My.Resources.DiEngineBack)
-            img.Save(RAM_APN & "\image\engine\DiEngineBack.png", Imaging.ImageFormat.Png)
+            img.Save(RAM_APN & "/image/engine/DiEngineBack.png", Imaging.ImageFormat.Png)
         Catch ex As Exception
         End Try
         Try
             Dim img As New Bitmap(My.Resources.UI_BUTTON_GRAY_T75)
-            img.Save(RAM_APN & "\image\engine\UI_BUTTON_GRAY_T75.png", Imaging.ImageFormat.Png)
+            img.Save(RAM_APN & "/image/engine/UI_BUTTON_GRAY_T75.png", Imaging.ImageFormat.Png)
         Catch ex As Exception
         End Try
         Try
             Dim img As New Bitmap(My.Resources.UI_DIALOGBOX_GRAY_T75)
-            img.Save(RAM_APN & "\image\engine\UI_DIALOGBOX_GRAY_T75.png", Imaging.ImageFormat.Png)
+            img.Save(RAM_APN & "/image/engine/UI_DIALOGBOX_GRAY_T75.png", Imaging.ImageFormat.Png)
         Catch ex As Exception
         End Try
         Try
             Dim img As New Bitmap(My.Resources.UI_NAMENSBOX_GRAY_T75)
-            img.Save(RAM_APN & "\image\engine\UI_NAMENSBOX_GRAY_T75.png", Imaging.ImageFormat.Png)
+            img.Save(RAM_APN & "/image/engine/UI_NAMENSBOX_GRAY_T75.png", Imaging.ImageFormat.Png)
         Catch ex As Exception
         End Try
 
@@ -263,7 +263,7 @@ Partial Public Class Form1
     Dim DIM_DESIGN_ED_Hintergundmusik As String 'X/" "
 
 
-    Private Sub CheckBox12_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox12_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox12.CheckedChanged
         If CheckBox12.Checked Then
             TextBox38.Enabled = True
         Else
@@ -372,7 +372,7 @@ Partial Public Class Form1
         R_Dialog()
     End Sub
 
-    Private Sub ButtonUseC1_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonUseC1_Click(sender As Object, e As EventArgs) Handles ButtonUseC1.Click
         ' An empty name leaves the previous speaker name and TextBox1 unchanged. The colours are
         ' checked on their own, so each field can update alone.
         If TextBoxNameC1.Text <> "" Then

@@ -71,7 +71,7 @@ Partial Public Class Form1
         R_Design()
     End Sub
 
-    Private Sub Button37_Click(sender As Object, e As EventArgs)
+    Private Sub Button37_Click(sender As Object, e As EventArgs) Handles Button37.Click
         LoadGames()
     End Sub
 
@@ -217,17 +217,17 @@ Partial Public Class Form1
             ' This path is relative to the working directory, while the picture handlers copy into
             ' APP_PARTH\RAM_APN. The two match only when the working directory is the application
             ' folder. An unreadable or missing file leaves the preview empty.
-            PictureBox1.BackgroundImage = Image.FromFile(RAM_APN & "\image\background\" & DIM_DIALOG_ED_hintergrundbild)
+            PictureBox1.BackgroundImage = Image.FromFile(RAM_APN & "/image/background/" & DIM_DIALOG_ED_hintergrundbild)
         Catch ex As Exception
             PictureBox1.BackgroundImage = Nothing
         End Try
         Try
-            PictureBox2.BackgroundImage = Image.FromFile(RAM_APN & "\image\char\" & DIM_DIALOG_ED_charakterbild)
+            PictureBox2.BackgroundImage = Image.FromFile(RAM_APN & "/image/char/" & DIM_DIALOG_ED_charakterbild)
         Catch ex As Exception
             PictureBox2.BackgroundImage = Nothing
         End Try
         Try
-            PictureBox3.BackgroundImage = Image.FromFile(RAM_APN & "\image\prechar\" & DIM_DIALOG_ED_prechrakterbild)
+            PictureBox3.BackgroundImage = Image.FromFile(RAM_APN & "/image/prechar/" & DIM_DIALOG_ED_prechrakterbild)
         Catch ex As Exception
             PictureBox3.BackgroundImage = Nothing
         End Try
@@ -319,7 +319,7 @@ Partial Public Class Form1
             Try
                 ' An existing file with the same name is kept and not overwritten; the entry then
                 ' refers to that existing file.
-                If My.Computer.FileSystem.FileExists(APP_PARTH & "\" & RAM_APN & "\image\background\" & Path.GetFileName(OpenFileDialog1.FileName)) = False Then
+                If My.Computer.FileSystem.FileExists(APP_PARTH & "/" & RAM_APN & "/image/background/" & Path.GetFileName(OpenFileDialog1.FileName)) = False Then
                     My.Computer.FileSystem.CopyFile(OpenFileDialog1.FileName, APP_PARTH & "\" & RAM_APN & "\image\background\" & Path.GetFileName(OpenFileDialog1.FileName))
                 End If
                 Application.DoEvents()
@@ -341,7 +341,7 @@ Partial Public Class Form1
             OpenFileDialog2.ShowDialog()
             Application.DoEvents()
             Try
-                If My.Computer.FileSystem.FileExists(APP_PARTH & "\" & RAM_APN & "\image\char\" & Path.GetFileName(OpenFileDialog2.FileName)) = False Then
+                If My.Computer.FileSystem.FileExists(APP_PARTH & "/" & RAM_APN & "/image/char/" & Path.GetFileName(OpenFileDialog2.FileName)) = False Then
                     My.Computer.FileSystem.CopyFile(OpenFileDialog2.FileName, APP_PARTH & "\" & RAM_APN & "\image\char\" & Path.GetFileName(OpenFileDialog2.FileName))
                 End If
                 Application.DoEvents()
@@ -362,7 +362,7 @@ Partial Public Class Form1
             OpenFileDialog3.ShowDialog()
             Application.DoEvents()
             Try
-                If My.Computer.FileSystem.FileExists(APP_PARTH & "\" & RAM_APN & "\image\prechar\" & Path.GetFileName(OpenFileDialog3.FileName)) = False Then
+                If My.Computer.FileSystem.FileExists(APP_PARTH & "/" & RAM_APN & "/image/prechar/" & Path.GetFileName(OpenFileDialog3.FileName)) = False Then
                     My.Computer.FileSystem.CopyFile(OpenFileDialog3.FileName, APP_PARTH & "\" & RAM_APN & "\image\prechar\" & Path.GetFileName(OpenFileDialog3.FileName))
                 End If
                 Application.DoEvents()
