@@ -51,7 +51,7 @@ Public Class CreatorTests
         Using creator = NewProject("Demo")
             creator.RadioButton6.Checked = True
             Type(creator.TextBox1, "Anna")
-            Type(creator.TextBox2, "Hallo" & vbCrLf & "Welt")
+            Type(creator.TextBox2, "Hallo" & Environment.NewLine & "Welt")
             Click(creator.Button7)
             Raise(creator.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
             creator.NumericUpDown1.Value = 5
@@ -77,7 +77,7 @@ Public Class CreatorTests
     Sub Option_line_is_followed_by_the_sub_lines_of_the_ticked_answers()
         Using creator = NewProject("Demo")
             Type(creator.TextBox5, "Eva")
-            Type(creator.TextBox6, "Wohin?")
+            Type(creator.TextBox6, "Wohin" & Environment.NewLine & "jetzt?")
             Type(creator.TextBox7, "Links")
             Type(creator.TextBox32, "L1")
             Type(creator.TextBox8, "W2")
@@ -88,7 +88,7 @@ Public Class CreatorTests
             creator.CheckBox6.Checked = False
             creator.NumericUpDown2.Value = 5
             Click(creator.Button25)
-            Assert.Equal({"O#-16777216#Eva#-16777216#Wohin?#1#-16777216#L1#Links#2#-16777216#R1#Rechts#3#-16777216###4#-16777216##;",
+            Assert.Equal({"O#-16777216#Eva#-16777216#Wohin~jetzt?#1#-16777216#L1#Links#2#-16777216#R1#Rechts#3#-16777216###4#-16777216##;",
                           "+#SUB#L1;", "+#END#L1#W2;", "+#SUB#R1;", "+#END#R1#W2;"}, Lines(creator.ListBox1).Skip(5))
             Assert.Equal(10D, creator.NumericUpDown2.Value)
         End Using

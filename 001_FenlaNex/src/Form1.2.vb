@@ -3,9 +3,10 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
    Private Sub R_Option()
-       ' vbNewLine is CR LF, so "Hallo" CR LF "Welt" becomes "Hallo~Welt" and the text stays on
-       ' one script line. A lone LF is left as is. Label27 below still shows the unconverted text.
-       DIM_OPTION_ED_dialogtext_converted = Replace(DIM_OPTION_ED_dialogtext, vbNewLine, "~")
+       ' The text box's line break (CR LF on Windows, LF under Mono) becomes "~", so "Hallo" and
+       ' "Welt" on two lines give "Hallo~Welt" and the text stays on one script line. Label27 below
+       ' still shows the unconverted text.
+       DIM_OPTION_ED_dialogtext_converted = Replace(DIM_OPTION_ED_dialogtext, Environment.NewLine, "~")
 
        ' DoEvents lets queued input run, so other handlers can change the fields before they are
        ' read below.

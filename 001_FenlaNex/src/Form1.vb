@@ -201,7 +201,7 @@ Partial Public Class Form1
         Application.DoEvents()
         ' Line breaks become "~" so an entry stays on one list line; reading back strips CRLF and
         ' splits on ";".
-        DIM_DIALOG_ED_dialogtext_converted = Replace(DIM_DIALOG_ED_dialogtext, Chr(13) & Chr(10), "~")
+        DIM_DIALOG_ED_dialogtext_converted = Replace(DIM_DIALOG_ED_dialogtext, Environment.NewLine, "~")
         Application.DoEvents()
         ' Builds one script entry of eleven "#"-separated fields ending in ";": type (D or I),
         ' sound effect, music, background, character, prechar, key tone, name colour, name, text
