@@ -159,9 +159,9 @@ Public Class Form1
                 Else
                     ' The full path is cached so an unchanged image is not reloaded from disk on
                     ' every line.
-                    If AktBackgroundimage = AGP & "image\background\" & READERline.Split("#")(3) Then
+                    If AktBackgroundimage = AGP & "image/background/" & READERline.Split("#")(3) Then
                     Else
-                        AktBackgroundimage = AGP & "image\background\" & READERline.Split("#")(3)
+                        AktBackgroundimage = AGP & "image/background/" & READERline.Split("#")(3)
                         BackgroundImage = Image.FromFile(AktBackgroundimage)
                     End If
                 End If
@@ -175,9 +175,9 @@ Public Class Form1
                 If READERline.Split("#")(4) = "X" Then
                     FrontPicBox.BackgroundImage = Nothing
                 Else
-                    If AktCharimage = AGP & "image\char\" & READERline.Split("#")(4) Then
+                    If AktCharimage = AGP & "image/char/" & READERline.Split("#")(4) Then
                     Else
-                        AktCharimage = AGP & "image\char\" & READERline.Split("#")(4)
+                        AktCharimage = AGP & "image/char/" & READERline.Split("#")(4)
                         FrontPicBox.BackgroundImage = Image.FromFile(AktCharimage)
                     End If
                 End If
@@ -190,9 +190,9 @@ Public Class Form1
                 If READERline.Split("#")(5) = "X" Then
                     FrontPicBox.Image = Nothing
                 Else
-                    If AktPreCharimage = AGP & "image\prechar\" & READERline.Split("#")(5) Then
+                    If AktPreCharimage = AGP & "image/prechar/" & READERline.Split("#")(5) Then
                     Else
-                        AktPreCharimage = AGP & "image\prechar\" & READERline.Split("#")(5)
+                        AktPreCharimage = AGP & "image/prechar/" & READERline.Split("#")(5)
                         FrontPicBox.Image = Image.FromFile(AktPreCharimage)
                     End If
                 End If
@@ -353,7 +353,7 @@ Public Class Form1
                 If READERline.Split("#")(1) = "X" Then
                     NamePanel.BackgroundImage = Nothing
                 Else
-                    NamePanel.BackgroundImage = Image.FromFile(AGP & "image\engine\" & READERline.Split("#")(1))
+                    NamePanel.BackgroundImage = Image.FromFile(AGP & "image/engine/" & READERline.Split("#")(1))
                 End If
             End If
 
@@ -364,7 +364,7 @@ Public Class Form1
                 If READERline.Split("#")(2) = "X" Then
                     DialogPanel.BackgroundImage = Nothing
                 Else
-                    DialogPanel.BackgroundImage = Image.FromFile(AGP & "image\engine\" & READERline.Split("#")(2))
+                    DialogPanel.BackgroundImage = Image.FromFile(AGP & "image/engine/" & READERline.Split("#")(2))
                 End If
             End If
 
@@ -375,7 +375,7 @@ Public Class Form1
                 If READERline.Split("#")(3) = "X" Then
                     NXButton.BackgroundImage = Nothing
                 Else
-                    NXButton.BackgroundImage = Image.FromFile(AGP & "image\engine\" & READERline.Split("#")(3))
+                    NXButton.BackgroundImage = Image.FromFile(AGP & "image/engine/" & READERline.Split("#")(3))
                 End If
             End If
 
@@ -712,7 +712,7 @@ Public Class Form1
             ASN = ALI.Split("|")(1).Replace("[", "").Replace(" ", "").Replace("]", "")
             Application.DoEvents()
 
-            AGP = "Games\" & AGN & "\"
+            AGP = "Games/" & AGN & "/"
 
             ' clear_form runs before the engine images are set, since it removes them.
             clear_form()
@@ -720,10 +720,10 @@ Public Class Form1
 
             READERrele = 6
 
-            BackgroundImage = Image.FromFile(AGP & "image\engine\DiEngineBack.png")
-            NXButton.BackgroundImage = Image.FromFile(AGP & "image\engine\UI_BUTTON_GRAY_T75.png")
-            DialogPanel.BackgroundImage = Image.FromFile(AGP & "image\engine\UI_DIALOGBOX_GRAY_T75.png")
-            NamePanel.BackgroundImage = Image.FromFile(AGP & "image\engine\UI_NAMENSBOX_GRAY_T75.png")
+            BackgroundImage = Image.FromFile(AGP & "image/engine/DiEngineBack.png")
+            NXButton.BackgroundImage = Image.FromFile(AGP & "image/engine/UI_BUTTON_GRAY_T75.png")
+            DialogPanel.BackgroundImage = Image.FromFile(AGP & "image/engine/UI_DIALOGBOX_GRAY_T75.png")
+            NamePanel.BackgroundImage = Image.FromFile(AGP & "image/engine/UI_NAMENSBOX_GRAY_T75.png")
             Application.DoEvents()
             READERinp = My.Computer.FileSystem.ReadAllText(AGP & "script\" & ASN & ".QSG")
             workread()
