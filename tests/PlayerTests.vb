@@ -140,6 +140,20 @@ Public Class PlayerTests
     End Sub
 
     <Fact>
+    Sub Playing_again_loads_the_pictures_and_music_again()
+        NewWorkingFolder()
+        SaveImage("Games/Demo/image/background/wald.png", 7)
+        Using player = Play("D##lied.mp3#wald.png#####-1#Eva#-1#Eins;", "Y#DOEND:NOW;")
+            Typed(player)
+            Click(player.NXButton)
+            Assert.True(player.MPanel.Visible)
+            Click(player.MButton5)
+            Assert.Equal(7, player.BackgroundImage.Width)
+            Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, player.AxWindowsMediaPlayer2.playState)
+        End Using
+    End Sub
+
+    <Fact>
     Sub Reading_past_the_last_entry_wraps_to_the_start()
         NewWorkingFolder()
         Using player = Play("D#######-1#Eva#-1#Eins;", "D#######-1#Eva#-1#Zwei;")

@@ -835,6 +835,8 @@ Public Class Form1
 
         FrontPicBox.BackgroundImage = Nothing
         BackgroundImage = Nothing
+        ' The cached names go with the pictures and the stopped music, so the next start loads them again.
+        AktBackgroundimage = "" : AktCharimage = "" : AxWindowsMediaPlayer2URL = ""
 
         OPLA1.Text = "" : OPLA2.Text = "" : OPLA3.Text = "" : OPLA4.Text = ""
         OPLA1.Visible = False : OPLA2.Visible = False : OPLA3.Visible = False : OPLA4.Visible = False
