@@ -14,6 +14,7 @@ Public Class StartTests
         WriteGame("Demo", "intro", "")
         Using player = Open(Of DalnoVia.Form1)()
             Assert.Equal({"Demo | [intro]"}, player.MListBox1.Items.Cast(Of String)())
+            Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, player.MAxWindowsMediaPlayerM.playState)
         End Using
     End Sub
 End Class
