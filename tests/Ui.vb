@@ -12,13 +12,12 @@ Module Ui
     Private watcher As Timer
 
     ''' <summary>Enters a new working folder holding an empty Games folder and the settings folder.</summary>
-    Function NewWorkingFolder() As String
+    Sub NewWorkingFolder()
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(Path.Combine(folder, "Games"))
         Directory.CreateDirectory(Path.Combine(folder, "DiEngine"))
         Environment.CurrentDirectory = folder
-        Return folder
-    End Function
+    End Sub
 
     ''' <summary>Lays out Games/game with the four engine images and one script.</summary>
     Sub WriteGame(game As String, script As String, text As String)
