@@ -1,5 +1,5 @@
 Public Class CreatorTests
-    Private Shared ReadOnly Header As String() = {"GarteVex - DiEngine;", "';", "';", "';", "';"}
+    Private Shared ReadOnly Header As String() = {"GarteVex - DiEngine;", "';", "';", "';", "';", "';"}
 
     Private Shared Function NewProject(name As String) As FenlaNex.Form1
         NewWorkingFolder()
@@ -86,11 +86,11 @@ Public Class CreatorTests
             Type(creator.TextBox10, "W2")
             creator.CheckBox5.Checked = False
             creator.CheckBox6.Checked = False
-            creator.NumericUpDown2.Value = 5
+            creator.NumericUpDown2.Value = 6
             Click(creator.Button25)
             Assert.Equal({"O#-16777216#Eva#-16777216#Wohin~jetzt?#1#-16777216#L1#Links#2#-16777216#R1#Rechts#3#-16777216###4#-16777216##;",
-                          "+#SUB#L1;", "+#END#L1#W2;", "+#SUB#R1;", "+#END#R1#W2;"}, Lines(creator.ListBox1).Skip(5))
-            Assert.Equal(10D, creator.NumericUpDown2.Value)
+                          "+#SUB#L1;", "+#END#L1#W2;", "+#SUB#R1;", "+#END#R1#W2;"}, Lines(creator.ListBox1).Skip(6))
+            Assert.Equal(11D, creator.NumericUpDown2.Value)
         End Using
     End Sub
 
@@ -120,7 +120,7 @@ Public Class CreatorTests
     Sub Sub_and_memory_lines_go_below_the_chosen_line()
         Using creator = NewProject("Demo")
             creator.TabControl1.SelectedIndex = 4
-            creator.ListBox1.SelectedIndex = 4
+            creator.ListBox1.SelectedIndex = 5
             Type(creator.TextBox18, "Kap2")
             Click(creator.Button31)
             creator.TextBox19.Text = "Kap1"
@@ -135,7 +135,7 @@ Public Class CreatorTests
             Click(creator.Button30)
             Type(creator.TextBox21, "Kap3")
             Click(creator.Button33)
-            Assert.Equal({"M#L#Kap3#2;", "M#S#2#Kap2;", "+#END#Kap1#Kap3;", "+#SUB#Kap2;"}, Lines(creator.ListBox1).Skip(5))
+            Assert.Equal({"M#L#Kap3#2;", "M#S#2#Kap2;", "+#END#Kap1#Kap3;", "+#SUB#Kap2;"}, Lines(creator.ListBox1).Skip(6))
         End Using
     End Sub
 
@@ -173,8 +173,9 @@ Public Class CreatorTests
             Click(creator.Button8)
             Click(creator.Button8)
             Assert.Equal({"GarteVex - DiEngine;", "';", "b;"}, Lines(creator.ListBox1).Take(3))
+            creator.ListBox1.SelectedIndex = 3
             Click(creator.Button11)
-            Assert.Equal(Header, Lines(creator.ListBox1))
+            Assert.Equal({"GarteVex - DiEngine;", "';", "b;", "';", "';", "';"}, Lines(creator.ListBox1))
         End Using
     End Sub
 
@@ -186,19 +187,19 @@ Public Class CreatorTests
             written = Lines(creator.ListBox1)
             Answer = DialogResult.Yes
             Click(creator.Button34)
-            creator.TextBox37.Text = "kap1"
+            creator.TextBox37.Text = "kap 1"
             creator.CheckBox2.Checked = True
             Click(creator.Button34)
         End Using
         Assert.Equal(String.Join(vbCrLf, written) & vbCrLf, File.ReadAllText("Games/Demo/script/go.QSG"))
 
         Using creator = Open(Of FenlaNex.Form1)()
-            Assert.Equal({"Demo | [go]", "Demo | [kap1]"}, Lines(creator.ListBox2).OrderBy(Function(s) s))
+            Assert.Equal({"Demo | [go]", "Demo | [kap_1]"}, Lines(creator.ListBox2).OrderBy(Function(s) s))
             Answer = DialogResult.Yes
-            creator.ListBox2.SelectedItem = "Demo | [kap1]"
+            creator.ListBox2.SelectedItem = "Demo | [kap_1]"
             Click(creator.Button35)
             Assert.Equal(written.Concat({"Y#DOEND:NOW;"}), Lines(creator.ListBox1))
-            Assert.Equal("kap1", creator.TextBox37.Text)
+            Assert.Equal("kap_1", creator.TextBox37.Text)
             Assert.Equal("Einlesen beendet!", Shown.Last())
         End Using
     End Sub

@@ -143,13 +143,52 @@ Public Class PlayerTests
     Sub Playing_again_loads_the_pictures_and_music_again()
         NewWorkingFolder()
         SaveImage("Games/Demo/image/background/wald.png", 7)
-        Using player = Play("D##lied.mp3#wald.png#####-1#Eva#-1#Eins;", "Y#DOEND:NOW;")
+        SaveImage("Games/Demo/image/prechar/hut.png", 3)
+        Using player = Play("D##lied.mp3#wald.png##hut.png###-1#Eva#-1#Eins;", "Y#DOEND:NOW;")
             Typed(player)
             Click(player.NXButton)
             Assert.True(player.MPanel.Visible)
+            Assert.Null(player.FrontPicBox.Image)
             Click(player.MButton5)
             Assert.Equal(7, player.BackgroundImage.Width)
+            Assert.Equal(3, player.FrontPicBox.Image.Width)
             Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, player.AxWindowsMediaPlayer2.playState)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Pictures_cleared_with_X_are_shown_when_named_again()
+        NewWorkingFolder()
+        SaveImage("Games/Demo/image/background/wald.png", 7)
+        SaveImage("Games/Demo/image/char/anna.png", 5)
+        SaveImage("Games/Demo/image/prechar/hut.png", 3)
+        Dim named = "D###wald.png#anna.png#hut.png##-1#Eva#-1#"
+        Using player = Play(named & "Eins;", "D####X#X##-1#Eva#-1#Zwei;", "Y######X####;", named & "Drei;")
+            Typed(player)
+            Click(player.NXButton)
+            Assert.Null(player.FrontPicBox.BackgroundImage)
+            Assert.Equal("Zwei", Typed(player))
+            Click(player.NXButton)
+            Assert.Equal("Drei", Typed(player))
+            Assert.Equal({7, 5, 3}, {player.BackgroundImage.Width, player.FrontPicBox.BackgroundImage.Width, player.FrontPicBox.Image.Width})
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Script_written_by_the_creator_plays_its_first_line_first()
+        NewWorkingFolder()
+        Using creator = Open(Of FenlaNex.Form1)()
+            creator.TextBox36.Text = "Demo"
+            Click(creator.Button12)
+            creator.ListBox1.Items.Add("D#######-1#Anna#-1#Erste;")
+            creator.ListBox1.Items.Add("D#######-1#Anna#-1#Zweite;")
+            Answer = DialogResult.Yes
+            Click(creator.Button34)
+        End Using
+        Using player = Open(Of DalnoVia.Form1)()
+            player.MListBox1.SelectedIndex = 0
+            Click(player.MButton5)
+            Assert.Equal("Erste", Typed(player))
         End Using
     End Sub
 

@@ -313,9 +313,7 @@ Partial Public Class Form1
 
    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
        Try
-           ' Remove matches by value, so with two identical lines the first one in the list is
-           ' removed, which need not be the selected row.
-           ListBox1.Items.Remove(ListBox1.SelectedItem)
+           ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
        Catch ex As Exception
 
        End Try

@@ -53,12 +53,12 @@ Partial Public Class Form1
             Else
                 Try
                     Try
-                        TextBox37.Text.Replace(" ", "_")
+                        TextBox37.Text = TextBox37.Text.Replace(" ", "_")
                     Catch ee As Exception
                     End Try
                     Application.DoEvents()
-                    ' The name is used as typed in TextBox37. If the write throws, for example on
-                    ' characters a path cannot hold, the script goes to go.QSG instead.
+                    ' The name is used with its spaces replaced by "_". If the write throws, for example
+                    ' on characters a path cannot hold, the script goes to go.QSG instead.
                     My.Computer.FileSystem.WriteAllText(RAM_APN & "\script\" & TextBox37.Text & ".QSG", RAM_WRITE_SCRIPT, False)
                 Catch eee As Exception
 
@@ -235,8 +235,10 @@ Partial Public Class Form1
         Application.DoEvents()
         ListBox1.Items.Clear()
         Application.DoEvents()
-        ' A new script always starts with this header line and four "';" lines.
+        ' A new script always starts with this header line and five "';" lines: the player
+        ' starts reading at its sixth line.
         ListBox1.Items.Add("GarteVex - DiEngine;")
+        ListBox1.Items.Add("';")
         ListBox1.Items.Add("';")
         ListBox1.Items.Add("';")
         ListBox1.Items.Add("';")

@@ -155,7 +155,7 @@ Public Class Form1
             Else
 
                 If READERline.Split("#")(3) = "X" Then
-                    BackgroundImage = Nothing
+                    BackgroundImage = Nothing : AktBackgroundimage = ""
                 Else
                     ' The full path is cached so an unchanged image is not reloaded from disk on
                     ' every line.
@@ -173,7 +173,7 @@ Public Class Form1
                 'kein Bild soll gewechselt werden
             Else
                 If READERline.Split("#")(4) = "X" Then
-                    FrontPicBox.BackgroundImage = Nothing
+                    FrontPicBox.BackgroundImage = Nothing : AktCharimage = ""
                 Else
                     If AktCharimage = AGP & "image/char/" & READERline.Split("#")(4) Then
                     Else
@@ -188,7 +188,7 @@ Public Class Form1
                 'kein Bild soll gewechselt werden
             Else
                 If READERline.Split("#")(5) = "X" Then
-                    FrontPicBox.Image = Nothing
+                    FrontPicBox.Image = Nothing : AktPreCharimage = ""
                 Else
                     If AktPreCharimage = AGP & "image/prechar/" & READERline.Split("#")(5) Then
                     Else
@@ -400,17 +400,17 @@ Public Class Form1
 
             Application.DoEvents()
             If READERline.Split("#")(6) = "X" Then
-                BackgroundImage = Nothing
+                BackgroundImage = Nothing : AktBackgroundimage = ""
                 Application.DoEvents()
             End If
 
             If READERline.Split("#")(7) = "X" Then
-                FrontPicBox.BackgroundImage = Nothing
+                FrontPicBox.BackgroundImage = Nothing : AktCharimage = ""
             End If
 
             Application.DoEvents()
             If READERline.Split("#")(8) = "X" Then
-                FrontPicBox.Image = Nothing
+                FrontPicBox.Image = Nothing : AktPreCharimage = ""
             End If
 
             Application.DoEvents()
@@ -835,8 +835,9 @@ Public Class Form1
 
         FrontPicBox.BackgroundImage = Nothing
         BackgroundImage = Nothing
+        FrontPicBox.Image = Nothing
         ' The cached names go with the pictures and the stopped music, so the next start loads them again.
-        AktBackgroundimage = "" : AktCharimage = "" : AxWindowsMediaPlayer2URL = ""
+        AktBackgroundimage = "" : AktCharimage = "" : AktPreCharimage = "" : AxWindowsMediaPlayer2URL = ""
 
         OPLA1.Text = "" : OPLA2.Text = "" : OPLA3.Text = "" : OPLA4.Text = ""
         OPLA1.Visible = False : OPLA2.Visible = False : OPLA3.Visible = False : OPLA4.Visible = False
