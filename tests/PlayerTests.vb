@@ -1,5 +1,5 @@
 Public Class PlayerTests
-    ''' <summary>The header that the creator writes; the player starts reading at entry 6.</summary>
+    ''' <summary>A header of six entries, as the creator writes one; the player starts reading at entry 6.</summary>
     Private Const Header As String = "GarteVex - DiEngine;" & vbCrLf & "';" & vbCrLf & "';" & vbCrLf & "';" & vbCrLf & "';" & vbCrLf & "+#SUB#S00000;" & vbCrLf
 
     ''' <summary>Starts the player in the working folder on a game whose script holds these lines.</summary>
