@@ -58,6 +58,18 @@ Public Class CreatorTests
             Click(creator.Button5)
             Assert.Equal("I###X####-16777216#Anna#-16777216#Hallo~Welt;", creator.ListBox1.Items(5))
             Assert.Equal(6D, creator.NumericUpDown1.Value)
+            Type(creator.TextBox2, "Ja; Nr. #1")
+            Assert.Equal("I###X####-16777216#Anna#-16777216#Ja； Nr. ＃1;", creator.TextBox3.Text)
+
+            ' The preview shows a file named X, as it does a picked one; the next refresh disposes it.
+            Using img As New Bitmap(3, 2)
+                img.Save("Games/Demo/image/background/X", Imaging.ImageFormat.Png)
+            End Using
+            Raise(creator.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
+            Dim shown = creator.PictureBox1.BackgroundImage
+            Assert.Equal(3, shown.Width)
+            Type(creator.TextBox1, "Anna")
+            Assert.Throws(Of ArgumentException)(Function() shown.Width)
         End Using
     End Sub
 
@@ -69,6 +81,9 @@ Public Class CreatorTests
             creator.TextBoxDiFaC1.Text = "-16776961"
             Click(creator.ButtonUseC1)
             Assert.Equal("Ben", creator.TextBox1.Text)
+            Assert.Equal("D#######-65536#Ben#-16776961#;", creator.TextBox3.Text)
+            creator.TextBoxNaFaC2.Text = "-rot"
+            Click(creator.ButtonUseC2)
             Assert.Equal("D#######-65536#Ben#-16776961#;", creator.TextBox3.Text)
         End Using
     End Sub
@@ -107,6 +122,9 @@ Public Class CreatorTests
             Type(creator.TextBox38, "song.mp3")
             Assert.NotNull(creator.NamePanel.BackgroundImage)
             Assert.NotNull(creator.NXButton.BackgroundImage)
+            Answer = DialogResult.Cancel
+            Click(creator.NamePanel)
+            Assert.StartsWith("Y#UI_NAMENSBOX_GRAY_T75.png#", creator.TextBox16.Text)
             creator.NumericUpDown3.Value = 5
             Click(creator.Button29)
             Assert.Equal("Y#UI_NAMENSBOX_GRAY_T75.png#UI_DIALOGBOX_GRAY_T75.png#UI_BUTTON_GRAY_T75.png#-1#Los#X###X#song.mp3;", creator.ListBox1.Items(5))
@@ -147,6 +165,9 @@ Public Class CreatorTests
             creator.TextBox18.Text = ""
             Click(creator.Button31)
             Assert.Equal(Color.Red, creator.TextBox18.BackColor)
+            creator.ListBox1.SelectedIndex = 5
+            Click(creator.Button31)
+            Assert.Equal(5, creator.ListBox1.SelectedIndex)
 
             Click(creator.Button20)
             Type(creator.TextBox21, " ")
@@ -154,6 +175,9 @@ Public Class CreatorTests
             Assert.Equal(Color.Red, creator.TextBox21.BackColor)
             Click(creator.Button32)
             Assert.False(creator.Panel11.Visible)
+            Click(creator.Button30)
+            Click(creator.Button33)
+            Assert.Equal(Color.Red, creator.TextBox21.BackColor)
             Assert.Equal(Header, Lines(creator.ListBox1))
         End Using
     End Sub
@@ -161,6 +185,9 @@ Public Class CreatorTests
     <Fact>
     Sub Source_editor_inserts_replaces_moves_and_deletes_the_chosen_line()
         Using creator = NewProject("Demo")
+            creator.TextBox4.Text = "a;"
+            Click(creator.Button6)
+            Assert.Equal(Header, Lines(creator.ListBox1))
             creator.ListBox1.SelectedIndex = 0
             Assert.Equal("GarteVex - DiEngine;", creator.TextBox4.Text)
             creator.TextBox4.Text = "a;"

@@ -4,7 +4,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Drives a program's Form1 as a user does, in a fresh working folder, and answers the message
-''' boxes that the code opens so that no modal box holds up the run.
+''' boxes and the file and colour dialogs that the code opens so that no modal box holds up the run.
 ''' </summary>
 Module Ui
     Public Answer As DialogResult = DialogResult.OK
@@ -48,7 +48,7 @@ Module Ui
     End Function
 
     Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
-        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) {"MessageBoxForm", "DialogForm"}.Contains(f.GetType().Name)).ToList()
             Dim text = box.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).
                 Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(box))).FirstOrDefault(Function(s) s <> "")
             Shown.Add(text)

@@ -6,35 +6,35 @@ Partial Public Class Form1
        ' The text box's line break (CR LF on Windows, LF under Mono) becomes "~", so "Hallo" and
        ' "Welt" on two lines give "Hallo~Welt" and the text stays on one script line. Label27 below
        ' still shows the unconverted text.
-       DIM_OPTION_ED_dialogtext_converted = Replace(DIM_OPTION_ED_dialogtext, Environment.NewLine, "~")
+       DIM_OPTION_ED_dialogtext_converted = Convert_separators(Replace(DIM_OPTION_ED_dialogtext, Environment.NewLine, "~"))
 
        ' DoEvents lets queued input run, so other handlers can change the fields before they are
        ' read below.
        Application.DoEvents()
 
        ' Fixed positional layout: tag "O", name colour, name, dialog colour and dialog text. Then,
-       ' for answers 1 to 4, the number, colour, target sub and answer text, ended by ";". Field
-       ' text goes in unescaped, so a "#" or ";" inside any field shifts or ends the fields.
+       ' for answers 1 to 4, the number, colour, target sub and answer text, ended by ";". A "#" or
+       ' ";" in the name, text or an answer goes in through Convert_separators.
        TextBox9.Text = "O#" & DIM_OPTION_ED_namensfeldfarbe & _
-           "#" & DIM_OPTION_ED_namensfeld & _
+           "#" & Convert_separators(DIM_OPTION_ED_namensfeld) & _
            "#" & DIM_OPTION_ED_dialogtextfarbe & _
            "#" & DIM_OPTION_ED_dialogtext_converted & _
            "#" & "1" & _
            "#" & DIM_OPTION_ED_antwort_1_farbe & _
            "#" & DIM_OPTION_ED_antwort_1_ziellabel & _
-           "#" & DIM_OPTION_ED_antwort_1_anzeigetext & _
+           "#" & Convert_separators(DIM_OPTION_ED_antwort_1_anzeigetext) & _
            "#" & "2" & _
            "#" & DIM_OPTION_ED_antwort_2_farbe & _
            "#" & DIM_OPTION_ED_antwort_2_ziellabel & _
-           "#" & DIM_OPTION_ED_antwort_2_anzeigetext & _
+           "#" & Convert_separators(DIM_OPTION_ED_antwort_2_anzeigetext) & _
            "#" & "3" & _
            "#" & DIM_OPTION_ED_antwort_3_farbe & _
            "#" & DIM_OPTION_ED_antwort_3_ziellabel & _
-           "#" & DIM_OPTION_ED_antwort_3_anzeigetext & _
+           "#" & Convert_separators(DIM_OPTION_ED_antwort_3_anzeigetext) & _
            "#" & "4" & _
            "#" & DIM_OPTION_ED_antwort_4_farbe & _
            "#" & DIM_OPTION_ED_antwort_4_ziellabel & _
-           "#" & DIM_OPTION_ED_antwort_4_anzeigetext & _
+           "#" & Convert_separators(DIM_OPTION_ED_antwort_4_anzeigetext) & _
            ";"
 
 
@@ -212,9 +212,8 @@ Partial Public Class Form1
    End Sub
 
    Private Sub Panel8_Click(sender As Object, e As EventArgs) Handles Panel8.Click
-       ' The dialog result is not checked. After Cancel, ColorDialog1.Color still holds the
-       ' previous pick, and that value is stored again.
-       ColorDialog1.ShowDialog()
+       ' Cancel keeps the colour; ColorDialog1.Color would still hold the previous pick.
+       If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return
        Application.DoEvents()
        DIM_OPTION_ED_antwort_4_farbe = ColorDialog1.Color.ToArgb
        Application.DoEvents()
@@ -223,7 +222,7 @@ Partial Public Class Form1
    End Sub
 
    Private Sub Panel7_Click(sender As Object, e As EventArgs) Handles Panel7.Click
-       ColorDialog1.ShowDialog()
+       If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return
        Application.DoEvents()
        DIM_OPTION_ED_antwort_3_farbe = ColorDialog1.Color.ToArgb
        Application.DoEvents()
@@ -232,7 +231,7 @@ Partial Public Class Form1
    End Sub
 
    Private Sub Panel6_Click(sender As Object, e As EventArgs) Handles Panel6.Click
-       ColorDialog1.ShowDialog()
+       If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return
        Application.DoEvents()
        DIM_OPTION_ED_antwort_2_farbe = ColorDialog1.Color.ToArgb
        Application.DoEvents()
@@ -241,7 +240,7 @@ Partial Public Class Form1
    End Sub
 
    Private Sub Panel5_Click(sender As Object, e As EventArgs) Handles Panel5.Click
-       ColorDialog1.ShowDialog()
+       If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return
        Application.DoEvents()
        DIM_OPTION_ED_antwort_1_farbe = ColorDialog1.Color.ToArgb
        Application.DoEvents()
@@ -250,7 +249,7 @@ Partial Public Class Form1
    End Sub
 
    Private Sub Panel4_Click(sender As Object, e As EventArgs) Handles Panel4.Click
-       ColorDialog1.ShowDialog()
+       If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return
        Application.DoEvents()
        DIM_OPTION_ED_dialogtextfarbe = ColorDialog1.Color.ToArgb
        Application.DoEvents()
@@ -259,7 +258,7 @@ Partial Public Class Form1
    End Sub
 
    Private Sub Panel3_Click(sender As Object, e As EventArgs) Handles Panel3.Click
-       ColorDialog1.ShowDialog()
+       If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return
        Application.DoEvents()
        DIM_OPTION_ED_namensfeldfarbe = ColorDialog1.Color.ToArgb
        Application.DoEvents()
@@ -355,7 +354,8 @@ Partial Public Class Form1
            TextBox18.Text = " " Or _
            TextBox18.Text = "S" Then
            TextBox18.BackColor = Color.Red
-           ListBox1.SelectedIndex = ListBox1.SelectedIndex + 1
+           ' The selection moves one row down, and stays on the last row.
+           If ListBox1.SelectedIndex < ListBox1.Items.Count - 1 Then ListBox1.SelectedIndex = ListBox1.SelectedIndex + 1
        Else
            ' SelectedIndex + 1 puts the new line below the selected row. With no selection (-1) it
            ' goes to the top.
@@ -444,18 +444,21 @@ Partial Public Class Form1
        NXButton.Text = DIM_DESIGN_ED_nextbutton_text
 
        ' A missing file or empty name only clears the preview image. The file name itself stays in
-       ' the Y line.
+       ' the Y line. The image shown before is disposed first, so its file is not held open.
        Try
+           NamePanel.BackgroundImage?.Dispose()
            NamePanel.BackgroundImage = Image.FromFile(RAM_APN & "/image/engine/" & DIM_DESIGN_ED_namensfeld)
        Catch ex As Exception
            NamePanel.BackgroundImage = Nothing
        End Try
        Try
+           DialogPanel.BackgroundImage?.Dispose()
            DialogPanel.BackgroundImage = Image.FromFile(RAM_APN & "/image/engine/" & DIM_DESIGN_ED_dialogfeld)
        Catch ex As Exception
            DialogPanel.BackgroundImage = Nothing
        End Try
        Try
+           NXButton.BackgroundImage?.Dispose()
            NXButton.BackgroundImage = Image.FromFile(RAM_APN & "/image/engine/" & DIM_DESIGN_ED_nextbutton)
        Catch ex As Exception
            NXButton.BackgroundImage = Nothing
@@ -489,11 +492,11 @@ Partial Public Class Form1
 
            OpenFileDialog1.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\image\engine"
            Application.DoEvents()
-           OpenFileDialog1.ShowDialog()
+           ' Cancel keeps the image; FileName would still hold an earlier pick, maybe for another panel.
+           If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
            Application.DoEvents()
            ' Only the file name is kept, and R_Design looks it up under RAM_APN\image\engine, so
-           ' an image from another folder will not show in the preview. The dialog result is not
-           ' checked, so whatever FileName holds after Cancel is stored.
+           ' an image from another folder will not show in the preview.
            DIM_DESIGN_ED_namensfeld = Path.GetFileName(OpenFileDialog1.FileName)
            Label44.Text = Path.GetFileName(OpenFileDialog1.FileName)
 
@@ -514,7 +517,7 @@ Partial Public Class Form1
 
            OpenFileDialog1.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\image\engine"
            Application.DoEvents()
-           OpenFileDialog1.ShowDialog()
+           If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
            Application.DoEvents()
            DIM_DESIGN_ED_dialogfeld = Path.GetFileName(OpenFileDialog1.FileName)
            Label46.Text = Path.GetFileName(OpenFileDialog1.FileName)
@@ -534,7 +537,7 @@ Partial Public Class Form1
 
            OpenFileDialog1.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\image\engine"
            Application.DoEvents()
-           OpenFileDialog1.ShowDialog()
+           If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
            Application.DoEvents()
            DIM_DESIGN_ED_nextbutton = Path.GetFileName(OpenFileDialog1.FileName)
            Label45.Text = Path.GetFileName(OpenFileDialog1.FileName)
@@ -582,7 +585,7 @@ Partial Public Class Form1
 
    Private Sub Panel9_Click(sender As Object, e As EventArgs)
 
-       ColorDialog1.ShowDialog()
+       If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return
        Application.DoEvents()
        DIM_DESIGN_ED_nextbutton_farbe = ColorDialog1.Color.ToArgb
        Application.DoEvents()
@@ -594,7 +597,7 @@ Partial Public Class Form1
    End Sub
 
    Private Sub Panel10_Click(sender As Object, e As EventArgs) Handles Panel10.Click
-       ColorDialog1.ShowDialog()
+       If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return
        Application.DoEvents()
        DIM_DESIGN_ED_nextbutton_farbe = ColorDialog1.Color.ToArgb
        Application.DoEvents()
@@ -633,9 +636,11 @@ Partial Public Class Form1
    End Sub
 
    Private Sub Button33_Click(sender As Object, e As EventArgs) Handles Button33.Click
-       ' Unlike Button31, "S" is accepted here as a value.
+       ' As in Button31, the placeholder "S" counts as empty: until a value is typed, TextBox22 still
+       ' holds the line of an earlier use.
        If TextBox21.Text = "" Or _
-          TextBox21.Text = " " Then
+          TextBox21.Text = " " Or _
+          TextBox21.Text = "S" Then
            TextBox21.BackColor = Color.Red
        Else
            ' TextBox22 is rebuilt only by TextBox21_KeyUp and NumericUpDown4_ValueChanged, so it
@@ -676,8 +681,8 @@ Partial Public Class Form1
            Case Windows.Forms.DialogResult.Yes
                Try
                    ' An empty list makes this assignment throw, and the Catch below turns that
-                   ' into the empty-script message. Any exception from Create_write_string lands
-                   ' there too and shows the same text.
+                   ' into the empty-script message. An exception from Create_write_string lands
+                   ' there too and shows its own text.
                    ListBox1.SelectedIndex = 0
                    Application.DoEvents()
                    Create_write_string()
@@ -685,7 +690,7 @@ Partial Public Class Form1
                    GroupBox23.Enabled = False
                    GroupBox28.Enabled = False
                Catch ex As Exception
-                   MsgBox("Leere Scripte können nicht geschrieben werden!")
+                   MsgBox(If(ListBox1.Items.Count = 0, "Leere Scripte können nicht geschrieben werden!", ex.Message))
                End Try
 
            Case Windows.Forms.DialogResult.No

@@ -19,22 +19,25 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Saves every ListBox1 line from the current selection to the end as the script, one line per
-    ''' entry with CrLf. It calls itself once per line, so select the first line first to save the
-    ''' whole list. A very long list means a deep call stack.
+    ''' entry with CrLf. It loops once per line, so select the first line first to save the
+    ''' whole list.
     ''' </summary>
     Private Sub Create_write_string()
+        ' A write that failed last time left its lines in the buffer; they are not written again.
+        RAM_WRITE_SCRIPT = ""
         Try
-            RAM_WRITE_SCRIPT = RAM_WRITE_SCRIPT & ListBox1.SelectedItem.ToString & vbCrLf
-            RAM_WRITE_SCRIPT_INTEGER = ListBox1.SelectedIndex
+            Do
+                RAM_WRITE_SCRIPT = RAM_WRITE_SCRIPT & ListBox1.SelectedItem.ToString & vbCrLf
+                RAM_WRITE_SCRIPT_INTEGER = ListBox1.SelectedIndex
 
 
-            ' DoEvents lets the list redraw while the selection moves line by line.
-            Application.DoEvents()
-            ' Moving past the last entry throws, and that exception is what ends the loop. The
-            ' Catch block below is the normal write path, not only error handling.
-            ListBox1.SelectedIndex = ListBox1.SelectedIndex + 1
-            Application.DoEvents()
-            Create_write_string()
+                ' DoEvents lets the list redraw while the selection moves line by line.
+                Application.DoEvents()
+                ' Moving past the last entry throws, and that exception is what ends the loop. The
+                ' Catch block below is the normal write path, not only error handling.
+                ListBox1.SelectedIndex = ListBox1.SelectedIndex + 1
+                Application.DoEvents()
+            Loop
         Catch ex As Exception
             ' Reached when the selection runs past the end. It is also reached straight away when
             ' nothing is selected, because SelectedItem is then Nothing.
@@ -172,25 +175,30 @@ Partial Public Class Form1
         My.Computer.FileSystem.CreateDirectory(RAM_APN & "\sound\tt")
         Application.DoEvents()
         ' Each resource is copied in its own Try so one failure does not stop the rest. Failures
-        ' are silent, and existing files of the same name are overwritten.
+        ' are silent, and existing files of the same name are overwritten. The pictures are
+        ' disposed once written.
         Try
-            Dim img As New Bitmap(My.Resources.DiEngineBack)
-            img.Save(RAM_APN & "/image/engine/DiEngineBack.png", Imaging.ImageFormat.Png)
+            Using res = My.Resources.DiEngineBack, img As New Bitmap(res)
+                img.Save(RAM_APN & "/image/engine/DiEngineBack.png", Imaging.ImageFormat.Png)
+            End Using
         Catch ex As Exception
         End Try
         Try
-            Dim img As New Bitmap(My.Resources.UI_BUTTON_GRAY_T75)
-            img.Save(RAM_APN & "/image/engine/UI_BUTTON_GRAY_T75.png", Imaging.ImageFormat.Png)
+            Using res = My.Resources.UI_BUTTON_GRAY_T75, img As New Bitmap(res)
+                img.Save(RAM_APN & "/image/engine/UI_BUTTON_GRAY_T75.png", Imaging.ImageFormat.Png)
+            End Using
         Catch ex As Exception
         End Try
         Try
-            Dim img As New Bitmap(My.Resources.UI_DIALOGBOX_GRAY_T75)
-            img.Save(RAM_APN & "/image/engine/UI_DIALOGBOX_GRAY_T75.png", Imaging.ImageFormat.Png)
+            Using res = My.Resources.UI_DIALOGBOX_GRAY_T75, img As New Bitmap(res)
+                img.Save(RAM_APN & "/image/engine/UI_DIALOGBOX_GRAY_T75.png", Imaging.ImageFormat.Png)
+            End Using
         Catch ex As Exception
         End Try
         Try
-            Dim img As New Bitmap(My.Resources.UI_NAMENSBOX_GRAY_T75)
-            img.Save(RAM_APN & "/image/engine/UI_NAMENSBOX_GRAY_T75.png", Imaging.ImageFormat.Png)
+            Using res = My.Resources.UI_NAMENSBOX_GRAY_T75, img As New Bitmap(res)
+                img.Save(RAM_APN & "/image/engine/UI_NAMENSBOX_GRAY_T75.png", Imaging.ImageFormat.Png)
+            End Using
         Catch ex As Exception
         End Try
 
@@ -352,11 +360,12 @@ Partial Public Class Form1
             OpenFileDialog7.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\sound\tt"
             Application.DoEvents()
 
-            OpenFileDialog7.ShowDialog()
+            ' Cancel keeps the key sound, also a cleared one; FileName would still hold an earlier pick.
+            If OpenFileDialog7.ShowDialog() <> DialogResult.OK Then Return
 
             Application.DoEvents()
-            ' Cancelling leaves FileName as the initial text or empty. Both are ignored so the
-            ' previous key sound stays.
+            ' An OK with FileName still the initial text or empty is ignored, so the previous key
+            ' sound stays.
             If OpenFileDialog7.FileName <> "Tastenton wählen..." And OpenFileDialog7.FileName <> "" Then
                 DIM_DIALOG_ED_tastenton = System.IO.Path.GetFileName(OpenFileDialog7.FileName)
             End If
@@ -381,13 +390,12 @@ Partial Public Class Form1
             TextBox1.Text = TextBoxNameC1.Text
             DIM_DIALOG_ED_namensfeld = TextBoxNameC1.Text
         End If
-        ' Only text starting with "-" is taken as a colour. An opaque ARGB colour stored as Int32
-        ' is negative, for example -16777216 for opaque black. Non-numeric text such as "-x" makes
-        ' CType throw, and nothing here catches it.
-        If TextBoxNaFaC1.Text <> "" And TextBoxNaFaC1.Text.StartsWith("-") Then
+        ' Only a number starting with "-" is taken as a colour. An opaque ARGB colour stored as
+        ' Int32 is negative, for example -16777216 for opaque black. Text such as "-x" is passed over.
+        If IsNumeric(TextBoxNaFaC1.Text) And TextBoxNaFaC1.Text.StartsWith("-") Then
             DIM_DIALOG_ED_namensfeldfarbe = CType(TextBoxNaFaC1.Text, Integer)
         End If
-        If TextBoxDiFaC1.Text <> "" And TextBoxDiFaC1.Text.StartsWith("-") Then
+        If IsNumeric(TextBoxDiFaC1.Text) And TextBoxDiFaC1.Text.StartsWith("-") Then
             DIM_DIALOG_ED_dialogtextfarbe = CType(TextBoxDiFaC1.Text, Integer)
         End If
         Application.DoEvents()
@@ -398,10 +406,10 @@ Partial Public Class Form1
             TextBox1.Text = TextBoxNameC2.Text
             DIM_DIALOG_ED_namensfeld = TextBoxNameC2.Text
         End If
-        If TextBoxNaFaC2.Text <> "" And TextBoxNaFaC2.Text.StartsWith("-") Then
+        If IsNumeric(TextBoxNaFaC2.Text) And TextBoxNaFaC2.Text.StartsWith("-") Then
             DIM_DIALOG_ED_namensfeldfarbe = CType(TextBoxNaFaC2.Text, Integer)
         End If
-        If TextBoxDiFaC2.Text <> "" And TextBoxDiFaC2.Text.StartsWith("-") Then
+        If IsNumeric(TextBoxDiFaC2.Text) And TextBoxDiFaC2.Text.StartsWith("-") Then
             DIM_DIALOG_ED_dialogtextfarbe = CType(TextBoxDiFaC2.Text, Integer)
         End If
         Application.DoEvents()
@@ -412,10 +420,10 @@ Partial Public Class Form1
             TextBox1.Text = TextBoxNameC3.Text
             DIM_DIALOG_ED_namensfeld = TextBoxNameC3.Text
         End If
-        If TextBoxNaFaC3.Text <> "" And TextBoxNaFaC3.Text.StartsWith("-") Then
+        If IsNumeric(TextBoxNaFaC3.Text) And TextBoxNaFaC3.Text.StartsWith("-") Then
             DIM_DIALOG_ED_namensfeldfarbe = CType(TextBoxNaFaC3.Text, Integer)
         End If
-        If TextBoxDiFaC3.Text <> "" And TextBoxDiFaC3.Text.StartsWith("-") Then
+        If IsNumeric(TextBoxDiFaC3.Text) And TextBoxDiFaC3.Text.StartsWith("-") Then
             DIM_DIALOG_ED_dialogtextfarbe = CType(TextBoxDiFaC3.Text, Integer)
         End If
         Application.DoEvents()
@@ -426,10 +434,10 @@ Partial Public Class Form1
             TextBox1.Text = TextBoxNameC4.Text
             DIM_DIALOG_ED_namensfeld = TextBoxNameC4.Text
         End If
-        If TextBoxNaFaC4.Text <> "" And TextBoxNaFaC4.Text.StartsWith("-") Then
+        If IsNumeric(TextBoxNaFaC4.Text) And TextBoxNaFaC4.Text.StartsWith("-") Then
             DIM_DIALOG_ED_namensfeldfarbe = CType(TextBoxNaFaC4.Text, Integer)
         End If
-        If TextBoxDiFaC4.Text <> "" And TextBoxDiFaC4.Text.StartsWith("-") Then
+        If IsNumeric(TextBoxDiFaC4.Text) And TextBoxDiFaC4.Text.StartsWith("-") Then
             DIM_DIALOG_ED_dialogtextfarbe = CType(TextBoxDiFaC4.Text, Integer)
         End If
         Application.DoEvents()
@@ -440,10 +448,10 @@ Partial Public Class Form1
             TextBox1.Text = TextBoxNameC5.Text
             DIM_DIALOG_ED_namensfeld = TextBoxNameC5.Text
         End If
-        If TextBoxNaFaC5.Text <> "" And TextBoxNaFaC5.Text.StartsWith("-") Then
+        If IsNumeric(TextBoxNaFaC5.Text) And TextBoxNaFaC5.Text.StartsWith("-") Then
             DIM_DIALOG_ED_namensfeldfarbe = CType(TextBoxNaFaC5.Text, Integer)
         End If
-        If TextBoxDiFaC5.Text <> "" And TextBoxDiFaC5.Text.StartsWith("-") Then
+        If IsNumeric(TextBoxDiFaC5.Text) And TextBoxDiFaC5.Text.StartsWith("-") Then
             DIM_DIALOG_ED_dialogtextfarbe = CType(TextBoxDiFaC5.Text, Integer)
         End If
         Application.DoEvents()
@@ -454,10 +462,10 @@ Partial Public Class Form1
             TextBox1.Text = TextBoxNameC6.Text
             DIM_DIALOG_ED_namensfeld = TextBoxNameC6.Text
         End If
-        If TextBoxNaFaC6.Text <> "" And TextBoxNaFaC6.Text.StartsWith("-") Then
+        If IsNumeric(TextBoxNaFaC6.Text) And TextBoxNaFaC6.Text.StartsWith("-") Then
             DIM_DIALOG_ED_namensfeldfarbe = CType(TextBoxNaFaC6.Text, Integer)
         End If
-        If TextBoxDiFaC6.Text <> "" And TextBoxDiFaC6.Text.StartsWith("-") Then
+        If IsNumeric(TextBoxDiFaC6.Text) And TextBoxDiFaC6.Text.StartsWith("-") Then
             DIM_DIALOG_ED_dialogtextfarbe = CType(TextBoxDiFaC6.Text, Integer)
         End If
         Application.DoEvents()

@@ -24,36 +24,39 @@ Partial Public Class Form1
         Me.Close()
     End Sub
     Private Sub Einlesen()
-        Try
-            ' The whole script is split again for every entry. An index past the last segment
-            ' throws, and the catch ends reading.
-            RAM_READ_SCRIPT_LINE = RAM_READ_SCRIPT.Split(";")(RAM_READ_SCRIPT_INTEGER)
-            Application.DoEvents()
-            RAM_READ_SCRIPT_LINE = RAM_READ_SCRIPT_LINE.Replace(Chr(13) + Chr(10), "")
-        Catch ex As Exception
-            MsgBox("Einlesen beendet!c")
-            Exit Sub
-        End Try
-
-        Try
-            RAM_READ_SCRIPT_INTEGER += 1
-            Application.DoEvents()
-            ' An empty segment ends reading. This covers the segment after the trailing ";", and
-            ' also any ";;" inside the script, after which no further entries are read.
-            If RAM_READ_SCRIPT_LINE = "" Then
-                MsgBox("Einlesen beendet!")
-            Else
-                ' The split removed the ";", so it is added back to keep list lines in the saved
-                ' entry format.
-                RAM_READ_SCRIPT_LINE = RAM_READ_SCRIPT_LINE & ";"
-                ListBox1.Items.Add(RAM_READ_SCRIPT_LINE)
+        ' One pass of the loop reads one entry, so a long script needs no deeper call stack.
+        Do
+            Try
+                ' The whole script is split again for every entry. An index past the last segment
+                ' throws, and the catch ends reading.
+                RAM_READ_SCRIPT_LINE = RAM_READ_SCRIPT.Split(";")(RAM_READ_SCRIPT_INTEGER)
                 Application.DoEvents()
-                ' Each entry adds one level of recursion.
-                Einlesen()
-            End If
-        Catch ex As Exception
-            MsgBox("Fehler beim einlesen des Scripts!")
-        End Try
+                RAM_READ_SCRIPT_LINE = RAM_READ_SCRIPT_LINE.Replace(Chr(13) + Chr(10), "")
+            Catch ex As Exception
+                MsgBox("Einlesen beendet!c")
+                Exit Sub
+            End Try
+
+            Try
+                RAM_READ_SCRIPT_INTEGER += 1
+                Application.DoEvents()
+                ' An empty segment ends reading. This covers the segment after the trailing ";", and
+                ' also any ";;" inside the script, after which no further entries are read.
+                If RAM_READ_SCRIPT_LINE = "" Then
+                    MsgBox("Einlesen beendet!")
+                    Exit Sub
+                Else
+                    ' The split removed the ";", so it is added back to keep list lines in the saved
+                    ' entry format.
+                    RAM_READ_SCRIPT_LINE = RAM_READ_SCRIPT_LINE & ";"
+                    ListBox1.Items.Add(RAM_READ_SCRIPT_LINE)
+                    Application.DoEvents()
+                End If
+            Catch ex As Exception
+                MsgBox("Fehler beim einlesen des Scripts!")
+                Exit Sub
+            End Try
+        Loop
     End Sub
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
         GroupBox6.Text = "DiEngine - Visional Sourcecode System   |  Ausgewählte Zeile:" & " " & ListBox1.SelectedIndex
@@ -78,14 +81,16 @@ Partial Public Class Form1
     Private Sub LoadGames()
         ListBox2.Items.Clear()
         Application.DoEvents()
-        ' The relative path resolves against the working directory. Every game folder needs a
-        ' script subfolder; otherwise GetFiles throws and listing stops.
-        Dim di As New IO.DirectoryInfo("Games\")
+        ' The relative path resolves against the working directory. Without a Games folder the
+        ' list stays empty, and a game folder without a script subfolder is passed over.
+        Dim di As New IO.DirectoryInfo("Games/")
+        If Not di.Exists Then Exit Sub
         Dim diar1 As IO.DirectoryInfo() = di.GetDirectories()
         Dim dra As IO.DirectoryInfo
 
         For Each dra In diar1
-            Dim diar11 As New IO.DirectoryInfo("Games\" & dra.Name & "\script\")
+            Dim diar11 As New IO.DirectoryInfo("Games/" & dra.Name & "/script/")
+            If Not diar11.Exists Then Continue For
 
             Dim drar11 As IO.FileInfo
             Dim fiar11 As IO.FileInfo() = diar11.GetFiles()
@@ -113,14 +118,14 @@ Partial Public Class Form1
                 Application.DoEvents()
                 Try
                     ' Setting index 0 throws when the list is empty. The catch then skips saving
-                    ' and the form still closes.
+                    ' and the form still closes; a failed write shows its own text.
                     ListBox1.SelectedIndex = 0
                     Application.DoEvents()
                     Create_write_string()
                     GroupBox23.Enabled = False
                     GroupBox28.Enabled = False
                 Catch ex As Exception
-                    MsgBox("Das Script ist leer und wird deshalb nicht gespeichert!")
+                    MsgBox(If(ListBox1.Items.Count = 0, "Das Script ist leer und wird deshalb nicht gespeichert!", ex.Message))
                     e.Cancel = False
                 End Try
             Case Windows.Forms.DialogResult.No
@@ -143,8 +148,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        ' Needs a selected line; with SelectedIndex -1 this throws.
-        ListBox1.Items.Item(ListBox1.SelectedIndex) = TextBox4.Text
+        ' Needs a selected line; with SelectedIndex -1 nothing is replaced.
+        If ListBox1.SelectedIndex > -1 Then ListBox1.Items.Item(ListBox1.SelectedIndex) = TextBox4.Text
     End Sub
 
 #End Region
@@ -201,14 +206,14 @@ Partial Public Class Form1
         Application.DoEvents()
         ' Line breaks become "~" so an entry stays on one list line; reading back strips CRLF and
         ' splits on ";".
-        DIM_DIALOG_ED_dialogtext_converted = Replace(DIM_DIALOG_ED_dialogtext, Environment.NewLine, "~")
+        DIM_DIALOG_ED_dialogtext_converted = Convert_separators(Replace(DIM_DIALOG_ED_dialogtext, Environment.NewLine, "~"))
         Application.DoEvents()
         ' Builds one script entry of eleven "#"-separated fields ending in ";": type (D or I),
         ' sound effect, music, background, character, prechar, key tone, name colour, name, text
         ' colour, text. Unset fields are Nothing and add nothing, e.g. name "Guard", text "Hi",
         ' default colours gives "D#######-16777216#Guard#-16777216#Hi;". Einlesen splits on ";",
-        ' so a name or text containing ";" or "#" breaks the entry apart.
-        TextBox3.Text = DIM_DIALOG_d_or_i & "#" & DIM_DIALOG_ED_soundeffekt & "#" & DIM_DIALOG_ED_hintergrundmusik & "#" & DIM_DIALOG_ED_hintergrundbild & "#" & DIM_DIALOG_ED_charakterbild & "#" & DIM_DIALOG_ED_prechrakterbild & "#" & DIM_DIALOG_ED_tastenton & "#" & DIM_DIALOG_ED_namensfeldfarbe & "#" & DIM_DIALOG_ED_namensfeld & "#" & DIM_DIALOG_ED_dialogtextfarbe & "#" & DIM_DIALOG_ED_dialogtext_converted & ";"
+        ' so a ";" or "#" in the name or text goes in through Convert_separators.
+        TextBox3.Text = DIM_DIALOG_d_or_i & "#" & DIM_DIALOG_ED_soundeffekt & "#" & DIM_DIALOG_ED_hintergrundmusik & "#" & DIM_DIALOG_ED_hintergrundbild & "#" & DIM_DIALOG_ED_charakterbild & "#" & DIM_DIALOG_ED_prechrakterbild & "#" & DIM_DIALOG_ED_tastenton & "#" & DIM_DIALOG_ED_namensfeldfarbe & "#" & Convert_separators(DIM_DIALOG_ED_namensfeld) & "#" & DIM_DIALOG_ED_dialogtextfarbe & "#" & DIM_DIALOG_ED_dialogtext_converted & ";"
         TextBox23.Text = DIM_DIALOG_ED_namensfeldfarbe
         TextBox24.Text = DIM_DIALOG_ED_dialogtextfarbe
         Panel1.BackColor = Color.FromArgb(DIM_DIALOG_ED_namensfeldfarbe)
@@ -216,17 +221,21 @@ Partial Public Class Form1
         Try
             ' This path is relative to the working directory, while the picture handlers copy into
             ' APP_PARTH\RAM_APN. The two match only when the working directory is the application
-            ' folder. An unreadable or missing file leaves the preview empty.
+            ' folder. An unreadable or missing file leaves the preview empty. The picture shown
+            ' before is disposed first, so its file is not held open.
+            PictureBox1.BackgroundImage?.Dispose()
             PictureBox1.BackgroundImage = Image.FromFile(RAM_APN & "/image/background/" & DIM_DIALOG_ED_hintergrundbild)
         Catch ex As Exception
             PictureBox1.BackgroundImage = Nothing
         End Try
         Try
+            PictureBox2.BackgroundImage?.Dispose()
             PictureBox2.BackgroundImage = Image.FromFile(RAM_APN & "/image/char/" & DIM_DIALOG_ED_charakterbild)
         Catch ex As Exception
             PictureBox2.BackgroundImage = Nothing
         End Try
         Try
+            PictureBox3.BackgroundImage?.Dispose()
             PictureBox3.BackgroundImage = Image.FromFile(RAM_APN & "/image/prechar/" & DIM_DIALOG_ED_prechrakterbild)
         Catch ex As Exception
             PictureBox3.BackgroundImage = Nothing
@@ -248,6 +257,14 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A ";" or "#" typed into a name or text would end the entry or the field early, so they
+    ''' go into the script as the full-width "；" and "＃", which look the same in the game.
+    ''' </summary>
+    Private Function Convert_separators(text As String) As String
+        Return Replace(Replace(text, ";", "；"), "#", "＃")
+    End Function
+
     Private Sub GroupBox4_MouseHover(sender As Object, e As EventArgs) Handles GroupBox4.MouseHover
         R_Dialog()
     End Sub
@@ -257,9 +274,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Panel1_Click(sender As Object, e As EventArgs) Handles Panel1.Click
-        ' The dialog result is not checked, so Cancel still applies ColorDialog1.Color, the last
-        ' colour picked.
-        ColorDialog1.ShowDialog()
+        ' Cancel keeps the colour; ColorDialog1.Color would still hold the last colour picked.
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return
         Application.DoEvents()
         DIM_DIALOG_ED_namensfeldfarbe = ColorDialog1.Color.ToArgb
         Application.DoEvents()
@@ -274,7 +290,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Panel2_Click(sender As Object, e As EventArgs) Handles Panel2.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return
         Application.DoEvents()
         DIM_DIALOG_ED_dialogtextfarbe = ColorDialog1.Color.ToArgb
         Application.DoEvents()
@@ -314,7 +330,8 @@ Partial Public Class Form1
         Try
             OpenFileDialog1.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\image\background"
             Application.DoEvents()
-            OpenFileDialog1.ShowDialog()
+            ' Cancel keeps the picture; FileName would still hold an earlier pick.
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
             Application.DoEvents()
             Try
                 ' An existing file with the same name is kept and not overwritten; the entry then
@@ -325,7 +342,7 @@ Partial Public Class Form1
                 Application.DoEvents()
                 DIM_DIALOG_ED_hintergrundbild = Path.GetFileName(OpenFileDialog1.FileName)
             Catch ex As Exception
-                ' If the copy fails, including when no file was picked, the field is cleared.
+                ' If the copy fails, the field is cleared.
                 DIM_DIALOG_ED_hintergrundbild = ""
             End Try
         Catch ex As Exception
@@ -338,7 +355,7 @@ Partial Public Class Form1
         Try
             OpenFileDialog2.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\image\char"
             Application.DoEvents()
-            OpenFileDialog2.ShowDialog()
+            If OpenFileDialog2.ShowDialog() <> DialogResult.OK Then Return
             Application.DoEvents()
             Try
                 If My.Computer.FileSystem.FileExists(APP_PARTH & "/" & RAM_APN & "/image/char/" & Path.GetFileName(OpenFileDialog2.FileName)) = False Then
@@ -359,7 +376,7 @@ Partial Public Class Form1
         Try
             OpenFileDialog3.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\image\prechar"
             Application.DoEvents()
-            OpenFileDialog3.ShowDialog()
+            If OpenFileDialog3.ShowDialog() <> DialogResult.OK Then Return
             Application.DoEvents()
             Try
                 If My.Computer.FileSystem.FileExists(APP_PARTH & "/" & RAM_APN & "/image/prechar/" & Path.GetFileName(OpenFileDialog3.FileName)) = False Then
@@ -396,7 +413,7 @@ Partial Public Class Form1
         Try
             OpenFileDialog4.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\sound\fx"
             Application.DoEvents()
-            OpenFileDialog4.ShowDialog()
+            If OpenFileDialog4.ShowDialog() <> DialogResult.OK Then Return
             Application.DoEvents()
             ' Only the file name is stored and nothing is copied, so the sound must already be in
             ' sound\fx.
@@ -411,7 +428,7 @@ Partial Public Class Form1
         Try
             OpenFileDialog5.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\sound\background"
             Application.DoEvents()
-            OpenFileDialog5.ShowDialog()
+            If OpenFileDialog5.ShowDialog() <> DialogResult.OK Then Return
             Application.DoEvents()
             DIM_DIALOG_ED_hintergrundmusik = Path.GetFileName(OpenFileDialog5.FileName)
         Catch ex As Exception
