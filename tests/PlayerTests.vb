@@ -113,9 +113,13 @@ Public Class PlayerTests
     <Fact>
     Sub Memory_load_jumps_to_the_stored_sub()
         NewWorkingFolder()
-        Using player = Play("M#S#2#K9;", "M#L#S00000#2;", "D#######-1#Eva#-1#Nicht hier;", "+#SUB#K9;", "D#######-1#Eva#-1#Geladen;")
+        Using player = Play("M#S#2#K9;", "M#L#S00000#2;", "D#######-1#Eva#-1#Nicht hier;", "+#SUB#K9;", "D#######-1#Eva#-1#Geladen;", "M#L#K9#3;")
             Assert.Equal("Geladen", Typed(player))
             Assert.Equal("K9", player.Label2.Text)
+            ' Slot 3 was never set, so no SUB answers the jump: the script ends with a message.
+            Click(player.NXButton)
+            Assert.Equal({"SUB  wurde im Script nicht gefunden!"}, Shown)
+            Assert.True(player.MPanel.Visible)
         End Using
     End Sub
 

@@ -3,6 +3,7 @@ Public Class Form1
     Dim PerCPU As New System.Diagnostics.PerformanceCounter
     Dim READERinp, READERproc, READERline, READERliou As String
     Dim READERrele As Integer = 6
+    Dim READERwrap As Boolean
     Dim ASub As String = "S00000"
     Dim NSub As String = "S00000"
     Dim IsAX2Run As Boolean
@@ -42,6 +43,7 @@ Public Class Form1
         ' therefore walks forward until the SUB line named in NSub. Dialog and option lines return
         ' without calling worktodo, which halts reading until the player clicks.
         If ASub = NSub Then
+            READERwrap = False
         Else
             worktodo()
         End If
@@ -60,7 +62,13 @@ Public Class Form1
             ' sets READERrele back to 6. This includes an index past the last entry and a line
             ' shorter than three characters. If ASub and NSub still differ, worktodo keeps
             ' skipping from entry 7, so a branch target earlier in the file is found after this
-            ' wrap.
+            ' wrap. A second wrap in the same search means the SUB is not in the script, and the
+            ' script ends.
+            If READERwrap And ASub <> NSub Then
+                MsgBox("SUB " & NSub & " wurde im Script nicht gefunden!")
+                DOEND_SCRIPT(False)
+            End If
+            READERwrap = ASub <> NSub
             READERrele = 6
         End Try
 
@@ -162,7 +170,7 @@ Public Class Form1
                     If AktBackgroundimage = AGP & "image/background/" & READERline.Split("#")(3) Then
                     Else
                         AktBackgroundimage = AGP & "image/background/" & READERline.Split("#")(3)
-                        BackgroundImage = Image.FromFile(AktBackgroundimage)
+                        BackgroundImage = replace_image(BackgroundImage, AktBackgroundimage)
                     End If
                 End If
 
@@ -178,7 +186,7 @@ Public Class Form1
                     If AktCharimage = AGP & "image/char/" & READERline.Split("#")(4) Then
                     Else
                         AktCharimage = AGP & "image/char/" & READERline.Split("#")(4)
-                        FrontPicBox.BackgroundImage = Image.FromFile(AktCharimage)
+                        FrontPicBox.BackgroundImage = replace_image(FrontPicBox.BackgroundImage, AktCharimage)
                     End If
                 End If
             End If
@@ -193,7 +201,7 @@ Public Class Form1
                     If AktPreCharimage = AGP & "image/prechar/" & READERline.Split("#")(5) Then
                     Else
                         AktPreCharimage = AGP & "image/prechar/" & READERline.Split("#")(5)
-                        FrontPicBox.Image = Image.FromFile(AktPreCharimage)
+                        FrontPicBox.Image = replace_image(FrontPicBox.Image, AktPreCharimage)
                     End If
                 End If
             End If
@@ -230,6 +238,15 @@ Public Class Form1
             worktodo()
         End If
     End Sub
+    ''' <summary>
+    ''' Loads a picture and then disposes the one it replaces, so that file is not held open. A file
+    ''' that cannot be loaded throws before anything is disposed.
+    ''' </summary>
+    Private Function replace_image(previous As Image, file As String) As Image
+        replace_image = Image.FromFile(file)
+        previous?.Dispose()
+    End Function
+
     Private Sub Subsystem()
 
 
@@ -353,7 +370,7 @@ Public Class Form1
                 If READERline.Split("#")(1) = "X" Then
                     NamePanel.BackgroundImage = Nothing
                 Else
-                    NamePanel.BackgroundImage = Image.FromFile(AGP & "image/engine/" & READERline.Split("#")(1))
+                    NamePanel.BackgroundImage = replace_image(NamePanel.BackgroundImage, AGP & "image/engine/" & READERline.Split("#")(1))
                 End If
             End If
 
@@ -364,7 +381,7 @@ Public Class Form1
                 If READERline.Split("#")(2) = "X" Then
                     DialogPanel.BackgroundImage = Nothing
                 Else
-                    DialogPanel.BackgroundImage = Image.FromFile(AGP & "image/engine/" & READERline.Split("#")(2))
+                    DialogPanel.BackgroundImage = replace_image(DialogPanel.BackgroundImage, AGP & "image/engine/" & READERline.Split("#")(2))
                 End If
             End If
 
@@ -375,7 +392,7 @@ Public Class Form1
                 If READERline.Split("#")(3) = "X" Then
                     NXButton.BackgroundImage = Nothing
                 Else
-                    NXButton.BackgroundImage = Image.FromFile(AGP & "image/engine/" & READERline.Split("#")(3))
+                    NXButton.BackgroundImage = replace_image(NXButton.BackgroundImage, AGP & "image/engine/" & READERline.Split("#")(3))
                 End If
             End If
 
@@ -632,12 +649,15 @@ Public Class Form1
     Private Sub LoadGames()
         MListBox1.Items.Clear()
         Application.DoEvents()
-        Dim games_folder As New IO.DirectoryInfo("Games\")
+        Dim games_folder As New IO.DirectoryInfo("Games/")
+        ' Without a Games folder the list stays empty, and a game without a script folder is passed over.
+        If Not games_folder.Exists Then Exit Sub
         Dim folder As IO.DirectoryInfo
         Dim file_script As IO.DirectoryInfo
         Dim file As IO.FileInfo
         For Each folder In games_folder.GetDirectories
-            file_script = New IO.DirectoryInfo("Games\" & folder.Name & "\script\")
+            file_script = New IO.DirectoryInfo("Games/" & folder.Name & "/script/")
+            If Not file_script.Exists Then Continue For
             For Each file In file_script.GetFiles
                 ' ".QSG" is removed case-sensitively, so "intro.QSG" in folder Game shows as "Game
                 ' | [intro]".
@@ -687,7 +707,10 @@ Public Class Form1
             NXButton.Enabled = True
             Application.DoEvents()
         Else
+            ' No second click starts another read while this one still reads and skips lines.
+            NXButton.Enabled = False
             worktodo()
+            NXButton.Enabled = True
         End If
 
 
@@ -802,7 +825,7 @@ Public Class Form1
         ' two-character line break, so "Hi~you" types in 7 ticks plus one closing tick, about 136
         ' ms.
         If CharPos < READERliou.Replace("~", vbNewLine).Length Then
-            DialogLabel.Text = DialogLabel.Text.Insert(CharPos, READERliou.Replace("~", vbNewLine).ElementAt(CharPos))
+            DialogLabel.Text = DialogLabel.Text.Insert(CharPos, READERliou.Replace("~", vbNewLine).Replace("²", " ").Replace("³", " ").ElementAt(CharPos))
         Else
             ' Set to -1 so the increment below leaves CharPos at 0 for the next line.
             CharPos = -1
@@ -833,6 +856,8 @@ Public Class Form1
         DialogLabel.Text = ""
         NameLabel.Text = ""
 
+        ' The pictures are disposed as they go, so their files are not held open.
+        FrontPicBox.BackgroundImage?.Dispose() : BackgroundImage?.Dispose() : FrontPicBox.Image?.Dispose()
         FrontPicBox.BackgroundImage = Nothing
         BackgroundImage = Nothing
         FrontPicBox.Image = Nothing
@@ -842,6 +867,7 @@ Public Class Form1
         OPLA1.Text = "" : OPLA2.Text = "" : OPLA3.Text = "" : OPLA4.Text = ""
         OPLA1.Visible = False : OPLA2.Visible = False : OPLA3.Visible = False : OPLA4.Visible = False
 
+        DialogPanel.BackgroundImage?.Dispose() : NamePanel.BackgroundImage?.Dispose() : NXButton.BackgroundImage?.Dispose()
         DialogPanel.BackgroundImage = Nothing
         NamePanel.BackgroundImage = Nothing
         NXButton.BackgroundImage = Nothing
