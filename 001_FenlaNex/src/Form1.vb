@@ -83,21 +83,19 @@ Partial Public Class Form1
         Application.DoEvents()
         ' The relative path resolves against the working directory. Without a Games folder the
         ' list stays empty, and a game folder without a script subfolder is passed over.
-        Dim di As New IO.DirectoryInfo("Games/")
-        If Not di.Exists Then Exit Sub
-        Dim diar1 As IO.DirectoryInfo() = di.GetDirectories()
-        Dim dra As IO.DirectoryInfo
+        Dim games_folder As New IO.DirectoryInfo("Games/")
+        If Not games_folder.Exists Then Exit Sub
+        Dim folder As IO.DirectoryInfo
 
-        For Each dra In diar1
-            Dim diar11 As New IO.DirectoryInfo("Games/" & dra.Name & "/script/")
-            If Not diar11.Exists Then Continue For
+        For Each folder In games_folder.GetDirectories()
+            Dim file_script As New IO.DirectoryInfo("Games/" & folder.Name & "/script/")
+            If Not file_script.Exists Then Continue For
 
-            Dim drar11 As IO.FileInfo
-            Dim fiar11 As IO.FileInfo() = diar11.GetFiles()
-            For Each drar11 In fiar11
+            Dim file As IO.FileInfo
+            For Each file In file_script.GetFiles()
                 ' E.g. Games\Demo\script\intro.QSG is listed as "Demo | [intro]". Replace removes
                 ' every case-sensitive ".QSG" in the name.
-                ListBox2.Items.Add(dra.Name & " | " & "[" & drar11.Name.Replace(".QSG", "") & "]")
+                ListBox2.Items.Add(folder.Name & " | " & "[" & file.Name.Replace(".QSG", "") & "]")
             Next
         Next
     End Sub
