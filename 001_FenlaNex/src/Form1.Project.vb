@@ -15,7 +15,7 @@ Partial Public Class Form1
     '   Charbild_ENABLED
     '   PREChar_ENABLED
     '   Soundeffekt_ENABLED
-    '   Hintergungmusik
+    '   Hintergrundmusik
 
     ''' <summary>
     ''' Saves every ListBox1 line from the current selection to the end as the script, one line per
@@ -266,11 +266,11 @@ Partial Public Class Form1
     ''' <summary>
     ''' The handlers below store "X" when checked and an empty string when unchecked.
     ''' </summary>
-    Dim DIM_DESIGN_ED_Hintergundbild_ENABLED As String 'X/" "
+    Dim DIM_DESIGN_ED_Hintergrundbild_ENABLED As String 'X/" "
     Dim DIM_DESIGN_ED_Charakterbild_ENABLED As String 'X/" "
     Dim DIM_DESIGN_ED_PRECharakterbild_ENABLED As String 'X/" "
     Dim DIM_DESIGN_ED_Soundeffekt_ENABLED As String 'X/" "
-    Dim DIM_DESIGN_ED_Hintergundmusik As String 'X/" "
+    Dim DIM_DESIGN_ED_Hintergrundmusik As String 'X/" "
 
 
     Private Sub CheckBox12_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox12.CheckedChanged
@@ -282,7 +282,7 @@ Partial Public Class Form1
             Application.DoEvents()
             ' Unchecking clears the music field and the stored value together, so the value never
             ' outlives its checkbox.
-            DIM_DESIGN_ED_Hintergundmusik = ""
+            DIM_DESIGN_ED_Hintergrundmusik = ""
             Application.DoEvents()
             R_Design()
         End If
@@ -291,10 +291,10 @@ Partial Public Class Form1
 
     Private Sub CheckBox7_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox7.CheckedChanged
         If CheckBox7.Checked Then
-            DIM_DESIGN_ED_Hintergundbild_ENABLED = "X"
+            DIM_DESIGN_ED_Hintergrundbild_ENABLED = "X"
 
         Else
-            DIM_DESIGN_ED_Hintergundbild_ENABLED = ""
+            DIM_DESIGN_ED_Hintergrundbild_ENABLED = ""
         End If
         R_Design()
     End Sub
@@ -338,11 +338,11 @@ Partial Public Class Form1
     Private Sub CheckBox11_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox11.CheckedChanged
         If CheckBox11.Checked Then
 
-            DIM_DESIGN_ED_Hintergundmusik = "X"
+            DIM_DESIGN_ED_Hintergrundmusik = "X"
 
         Else
 
-            DIM_DESIGN_ED_Hintergundmusik = ""
+            DIM_DESIGN_ED_Hintergrundmusik = ""
         End If
         R_Design()
     End Sub
@@ -355,9 +355,9 @@ Partial Public Class Form1
     Private Sub Button36_Click(sender As Object, e As EventArgs) Handles Button36.Click
         Try
 
-            ' RAM_APN is relative, so APP_PARTH is prefixed to give the dialog an absolute start
+            ' RAM_APN is relative, so APP_PATH is prefixed to give the dialog an absolute start
             ' folder.
-            OpenFileDialog7.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\sound\tt"
+            OpenFileDialog7.InitialDirectory = APP_PATH & "\" & RAM_APN & "\sound\tt"
             Application.DoEvents()
 
             ' Cancel keeps the key sound, also a cleared one; FileName would still hold an earlier pick.

@@ -424,11 +424,11 @@ Partial Public Class Form1
            "#" & DIM_DESIGN_ED_nextbutton & _
            "#" & DIM_DESIGN_ED_nextbutton_farbe & _
            "#" & DIM_DESIGN_ED_nextbutton_text & _
-           "#" & DIM_DESIGN_ED_Hintergundbild_ENABLED & _
+           "#" & DIM_DESIGN_ED_Hintergrundbild_ENABLED & _
            "#" & DIM_DESIGN_ED_Charakterbild_ENABLED & _
            "#" & DIM_DESIGN_ED_PRECharakterbild_ENABLED & _
            "#" & DIM_DESIGN_ED_Soundeffekt_ENABLED & _
-           "#" & DIM_DESIGN_ED_Hintergundmusik & _
+           "#" & DIM_DESIGN_ED_Hintergrundmusik & _
            ";"
 
        Label44.Text = DIM_DESIGN_ED_namensfeld
@@ -490,7 +490,7 @@ Partial Public Class Form1
        Try
 
 
-           OpenFileDialog1.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\image\engine"
+           OpenFileDialog1.InitialDirectory = APP_PATH & "\" & RAM_APN & "\image\engine"
            Application.DoEvents()
            ' Cancel keeps the image; FileName would still hold an earlier pick, maybe for another panel.
            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
@@ -515,7 +515,7 @@ Partial Public Class Form1
        Try
 
 
-           OpenFileDialog1.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\image\engine"
+           OpenFileDialog1.InitialDirectory = APP_PATH & "\" & RAM_APN & "\image\engine"
            Application.DoEvents()
            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
            Application.DoEvents()
@@ -535,7 +535,7 @@ Partial Public Class Form1
        Try
 
 
-           OpenFileDialog1.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\image\engine"
+           OpenFileDialog1.InitialDirectory = APP_PATH & "\" & RAM_APN & "\image\engine"
            Application.DoEvents()
            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
            Application.DoEvents()
@@ -578,7 +578,7 @@ Partial Public Class Form1
    End Sub
 
    Private Sub TextBox38_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox38.KeyUp
-       DIM_DESIGN_ED_Hintergundmusik = TextBox38.Text
+       DIM_DESIGN_ED_Hintergrundmusik = TextBox38.Text
        Application.DoEvents()
        R_Design()
    End Sub

@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Folder of the running executable; the copy targets in the picture handlers build on it.
     ''' </summary>
-    Dim APP_PARTH As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetEntryAssembly().Location)
+    Dim APP_PATH As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetEntryAssembly().Location)
     Dim RAM_WRITE_SCRIPT As String = ""
     Dim RAM_WRITE_SCRIPT_INTEGER As Integer = 0
     Dim RAM_APN As String = "Game"
@@ -167,7 +167,7 @@ Partial Public Class Form1
     Dim DIM_DIALOG_ED_hintergrundmusik As String
     Dim DIM_DIALOG_ED_hintergrundbild As String
     Dim DIM_DIALOG_ED_charakterbild As String
-    Dim DIM_DIALOG_ED_prechrakterbild As String
+    Dim DIM_DIALOG_ED_precharakterbild As String
     Dim DIM_DIALOG_ED_tastenton As String
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ' Rebuilds TextBox3 from the fields first, so manual edits in TextBox3 are overwritten
@@ -211,14 +211,14 @@ Partial Public Class Form1
         ' colour, text. Unset fields are Nothing and add nothing, e.g. name "Guard", text "Hi",
         ' default colours gives "D#######-16777216#Guard#-16777216#Hi;". Einlesen splits on ";",
         ' so a ";" or "#" in the name or text goes in through Convert_separators.
-        TextBox3.Text = DIM_DIALOG_d_or_i & "#" & DIM_DIALOG_ED_soundeffekt & "#" & DIM_DIALOG_ED_hintergrundmusik & "#" & DIM_DIALOG_ED_hintergrundbild & "#" & DIM_DIALOG_ED_charakterbild & "#" & DIM_DIALOG_ED_prechrakterbild & "#" & DIM_DIALOG_ED_tastenton & "#" & DIM_DIALOG_ED_namensfeldfarbe & "#" & Convert_separators(DIM_DIALOG_ED_namensfeld) & "#" & DIM_DIALOG_ED_dialogtextfarbe & "#" & DIM_DIALOG_ED_dialogtext_converted & ";"
+        TextBox3.Text = DIM_DIALOG_d_or_i & "#" & DIM_DIALOG_ED_soundeffekt & "#" & DIM_DIALOG_ED_hintergrundmusik & "#" & DIM_DIALOG_ED_hintergrundbild & "#" & DIM_DIALOG_ED_charakterbild & "#" & DIM_DIALOG_ED_precharakterbild & "#" & DIM_DIALOG_ED_tastenton & "#" & DIM_DIALOG_ED_namensfeldfarbe & "#" & Convert_separators(DIM_DIALOG_ED_namensfeld) & "#" & DIM_DIALOG_ED_dialogtextfarbe & "#" & DIM_DIALOG_ED_dialogtext_converted & ";"
         TextBox23.Text = DIM_DIALOG_ED_namensfeldfarbe
         TextBox24.Text = DIM_DIALOG_ED_dialogtextfarbe
         Panel1.BackColor = Color.FromArgb(DIM_DIALOG_ED_namensfeldfarbe)
         Panel2.BackColor = Color.FromArgb(DIM_DIALOG_ED_dialogtextfarbe)
         Try
             ' This path is relative to the working directory, while the picture handlers copy into
-            ' APP_PARTH\RAM_APN. The two match only when the working directory is the application
+            ' APP_PATH\RAM_APN. The two match only when the working directory is the application
             ' folder. An unreadable or missing file leaves the preview empty. The picture shown
             ' before is disposed first, so its file is not held open.
             PictureBox1.BackgroundImage?.Dispose()
@@ -234,7 +234,7 @@ Partial Public Class Form1
         End Try
         Try
             PictureBox3.BackgroundImage?.Dispose()
-            PictureBox3.BackgroundImage = Image.FromFile(RAM_APN & "/image/prechar/" & DIM_DIALOG_ED_prechrakterbild)
+            PictureBox3.BackgroundImage = Image.FromFile(RAM_APN & "/image/prechar/" & DIM_DIALOG_ED_precharakterbild)
         Catch ex As Exception
             PictureBox3.BackgroundImage = Nothing
         End Try
@@ -326,7 +326,7 @@ Partial Public Class Form1
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Try
-            OpenFileDialog1.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\image\background"
+            OpenFileDialog1.InitialDirectory = APP_PATH & "\" & RAM_APN & "\image\background"
             Application.DoEvents()
             ' Cancel keeps the picture; FileName would still hold an earlier pick.
             If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
@@ -334,8 +334,8 @@ Partial Public Class Form1
             Try
                 ' An existing file with the same name is kept and not overwritten; the entry then
                 ' refers to that existing file.
-                If My.Computer.FileSystem.FileExists(APP_PARTH & "/" & RAM_APN & "/image/background/" & Path.GetFileName(OpenFileDialog1.FileName)) = False Then
-                    My.Computer.FileSystem.CopyFile(OpenFileDialog1.FileName, APP_PARTH & "\" & RAM_APN & "\image\background\" & Path.GetFileName(OpenFileDialog1.FileName))
+                If My.Computer.FileSystem.FileExists(APP_PATH & "/" & RAM_APN & "/image/background/" & Path.GetFileName(OpenFileDialog1.FileName)) = False Then
+                    My.Computer.FileSystem.CopyFile(OpenFileDialog1.FileName, APP_PATH & "\" & RAM_APN & "\image\background\" & Path.GetFileName(OpenFileDialog1.FileName))
                 End If
                 Application.DoEvents()
                 DIM_DIALOG_ED_hintergrundbild = Path.GetFileName(OpenFileDialog1.FileName)
@@ -351,13 +351,13 @@ Partial Public Class Form1
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         Try
-            OpenFileDialog2.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\image\char"
+            OpenFileDialog2.InitialDirectory = APP_PATH & "\" & RAM_APN & "\image\char"
             Application.DoEvents()
             If OpenFileDialog2.ShowDialog() <> DialogResult.OK Then Return
             Application.DoEvents()
             Try
-                If My.Computer.FileSystem.FileExists(APP_PARTH & "/" & RAM_APN & "/image/char/" & Path.GetFileName(OpenFileDialog2.FileName)) = False Then
-                    My.Computer.FileSystem.CopyFile(OpenFileDialog2.FileName, APP_PARTH & "\" & RAM_APN & "\image\char\" & Path.GetFileName(OpenFileDialog2.FileName))
+                If My.Computer.FileSystem.FileExists(APP_PATH & "/" & RAM_APN & "/image/char/" & Path.GetFileName(OpenFileDialog2.FileName)) = False Then
+                    My.Computer.FileSystem.CopyFile(OpenFileDialog2.FileName, APP_PATH & "\" & RAM_APN & "\image\char\" & Path.GetFileName(OpenFileDialog2.FileName))
                 End If
                 Application.DoEvents()
                 DIM_DIALOG_ED_charakterbild = Path.GetFileName(OpenFileDialog2.FileName)
@@ -372,18 +372,18 @@ Partial Public Class Form1
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
         Try
-            OpenFileDialog3.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\image\prechar"
+            OpenFileDialog3.InitialDirectory = APP_PATH & "\" & RAM_APN & "\image\prechar"
             Application.DoEvents()
             If OpenFileDialog3.ShowDialog() <> DialogResult.OK Then Return
             Application.DoEvents()
             Try
-                If My.Computer.FileSystem.FileExists(APP_PARTH & "/" & RAM_APN & "/image/prechar/" & Path.GetFileName(OpenFileDialog3.FileName)) = False Then
-                    My.Computer.FileSystem.CopyFile(OpenFileDialog3.FileName, APP_PARTH & "\" & RAM_APN & "\image\prechar\" & Path.GetFileName(OpenFileDialog3.FileName))
+                If My.Computer.FileSystem.FileExists(APP_PATH & "/" & RAM_APN & "/image/prechar/" & Path.GetFileName(OpenFileDialog3.FileName)) = False Then
+                    My.Computer.FileSystem.CopyFile(OpenFileDialog3.FileName, APP_PATH & "\" & RAM_APN & "\image\prechar\" & Path.GetFileName(OpenFileDialog3.FileName))
                 End If
                 Application.DoEvents()
-                DIM_DIALOG_ED_prechrakterbild = Path.GetFileName(OpenFileDialog3.FileName)
+                DIM_DIALOG_ED_precharakterbild = Path.GetFileName(OpenFileDialog3.FileName)
             Catch ex As Exception
-                DIM_DIALOG_ED_prechrakterbild = ""
+                DIM_DIALOG_ED_precharakterbild = ""
             End Try
         Catch ex As Exception
             MsgBox("Bitte melde folgenden Fehlercode an Alex: DEC-ADDPCH-2")
@@ -403,13 +403,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
-        DIM_DIALOG_ED_prechrakterbild = "X"
+        DIM_DIALOG_ED_precharakterbild = "X"
         R_Dialog()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            OpenFileDialog4.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\sound\fx"
+            OpenFileDialog4.InitialDirectory = APP_PATH & "\" & RAM_APN & "\sound\fx"
             Application.DoEvents()
             If OpenFileDialog4.ShowDialog() <> DialogResult.OK Then Return
             Application.DoEvents()
@@ -424,7 +424,7 @@ Partial Public Class Form1
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Try
-            OpenFileDialog5.InitialDirectory = APP_PARTH & "\" & RAM_APN & "\sound\background"
+            OpenFileDialog5.InitialDirectory = APP_PATH & "\" & RAM_APN & "\sound\background"
             Application.DoEvents()
             If OpenFileDialog5.ShowDialog() <> DialogResult.OK Then Return
             Application.DoEvents()
@@ -455,7 +455,7 @@ Partial Public Class Form1
     Dim DIM_OPTION_ED_hintergrundmusik As String
     Dim DIM_OPTION_ED_hintergrundbild As String
     Dim DIM_OPTION_ED_charakterbild As String
-    Dim DIM_OPTION_ED_prechrakterbild As String
+    Dim DIM_OPTION_ED_precharakterbild As String
     Dim DIM_OPTION_ED_tastenton As String
 
     Dim DIM_OPTION_ED_antwort_1_anzeigetext As String
