@@ -96,7 +96,7 @@ Partial Public Class Form1
                 ' The list is cleared before the selection is checked, so a failed load still
                 ' leaves ListBox1 empty.
                 ListBox1.Items.Clear()
-                RAM_LB2S = CType(ListBox2.SelectedItem, String)
+                RAM_LB2S = ListBox2.SelectedItem
                 Application.DoEvents()
                 Try
                     ' The last character of the part before "|" is dropped. For "MyGame |[go]"
@@ -393,10 +393,10 @@ Partial Public Class Form1
         ' Only a number starting with "-" is taken as a colour. An opaque ARGB colour stored as
         ' Int32 is negative, for example -16777216 for opaque black. Text such as "-x" is passed over.
         If IsNumeric(TextBoxNaFaC1.Text) And TextBoxNaFaC1.Text.StartsWith("-") Then
-            DIM_DIALOG_ED_namensfeldfarbe = CType(TextBoxNaFaC1.Text, Integer)
+            DIM_DIALOG_ED_namensfeldfarbe = TextBoxNaFaC1.Text
         End If
         If IsNumeric(TextBoxDiFaC1.Text) And TextBoxDiFaC1.Text.StartsWith("-") Then
-            DIM_DIALOG_ED_dialogtextfarbe = CType(TextBoxDiFaC1.Text, Integer)
+            DIM_DIALOG_ED_dialogtextfarbe = TextBoxDiFaC1.Text
         End If
         Application.DoEvents()
         R_Dialog()
@@ -407,10 +407,10 @@ Partial Public Class Form1
             DIM_DIALOG_ED_namensfeld = TextBoxNameC2.Text
         End If
         If IsNumeric(TextBoxNaFaC2.Text) And TextBoxNaFaC2.Text.StartsWith("-") Then
-            DIM_DIALOG_ED_namensfeldfarbe = CType(TextBoxNaFaC2.Text, Integer)
+            DIM_DIALOG_ED_namensfeldfarbe = TextBoxNaFaC2.Text
         End If
         If IsNumeric(TextBoxDiFaC2.Text) And TextBoxDiFaC2.Text.StartsWith("-") Then
-            DIM_DIALOG_ED_dialogtextfarbe = CType(TextBoxDiFaC2.Text, Integer)
+            DIM_DIALOG_ED_dialogtextfarbe = TextBoxDiFaC2.Text
         End If
         Application.DoEvents()
         R_Dialog()
@@ -421,10 +421,10 @@ Partial Public Class Form1
             DIM_DIALOG_ED_namensfeld = TextBoxNameC3.Text
         End If
         If IsNumeric(TextBoxNaFaC3.Text) And TextBoxNaFaC3.Text.StartsWith("-") Then
-            DIM_DIALOG_ED_namensfeldfarbe = CType(TextBoxNaFaC3.Text, Integer)
+            DIM_DIALOG_ED_namensfeldfarbe = TextBoxNaFaC3.Text
         End If
         If IsNumeric(TextBoxDiFaC3.Text) And TextBoxDiFaC3.Text.StartsWith("-") Then
-            DIM_DIALOG_ED_dialogtextfarbe = CType(TextBoxDiFaC3.Text, Integer)
+            DIM_DIALOG_ED_dialogtextfarbe = TextBoxDiFaC3.Text
         End If
         Application.DoEvents()
         R_Dialog()
@@ -435,10 +435,10 @@ Partial Public Class Form1
             DIM_DIALOG_ED_namensfeld = TextBoxNameC4.Text
         End If
         If IsNumeric(TextBoxNaFaC4.Text) And TextBoxNaFaC4.Text.StartsWith("-") Then
-            DIM_DIALOG_ED_namensfeldfarbe = CType(TextBoxNaFaC4.Text, Integer)
+            DIM_DIALOG_ED_namensfeldfarbe = TextBoxNaFaC4.Text
         End If
         If IsNumeric(TextBoxDiFaC4.Text) And TextBoxDiFaC4.Text.StartsWith("-") Then
-            DIM_DIALOG_ED_dialogtextfarbe = CType(TextBoxDiFaC4.Text, Integer)
+            DIM_DIALOG_ED_dialogtextfarbe = TextBoxDiFaC4.Text
         End If
         Application.DoEvents()
         R_Dialog()
@@ -449,10 +449,10 @@ Partial Public Class Form1
             DIM_DIALOG_ED_namensfeld = TextBoxNameC5.Text
         End If
         If IsNumeric(TextBoxNaFaC5.Text) And TextBoxNaFaC5.Text.StartsWith("-") Then
-            DIM_DIALOG_ED_namensfeldfarbe = CType(TextBoxNaFaC5.Text, Integer)
+            DIM_DIALOG_ED_namensfeldfarbe = TextBoxNaFaC5.Text
         End If
         If IsNumeric(TextBoxDiFaC5.Text) And TextBoxDiFaC5.Text.StartsWith("-") Then
-            DIM_DIALOG_ED_dialogtextfarbe = CType(TextBoxDiFaC5.Text, Integer)
+            DIM_DIALOG_ED_dialogtextfarbe = TextBoxDiFaC5.Text
         End If
         Application.DoEvents()
         R_Dialog()
@@ -463,10 +463,10 @@ Partial Public Class Form1
             DIM_DIALOG_ED_namensfeld = TextBoxNameC6.Text
         End If
         If IsNumeric(TextBoxNaFaC6.Text) And TextBoxNaFaC6.Text.StartsWith("-") Then
-            DIM_DIALOG_ED_namensfeldfarbe = CType(TextBoxNaFaC6.Text, Integer)
+            DIM_DIALOG_ED_namensfeldfarbe = TextBoxNaFaC6.Text
         End If
         If IsNumeric(TextBoxDiFaC6.Text) And TextBoxDiFaC6.Text.StartsWith("-") Then
-            DIM_DIALOG_ED_dialogtextfarbe = CType(TextBoxDiFaC6.Text, Integer)
+            DIM_DIALOG_ED_dialogtextfarbe = TextBoxDiFaC6.Text
         End If
         Application.DoEvents()
         R_Dialog()

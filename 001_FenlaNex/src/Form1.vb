@@ -181,7 +181,7 @@ Partial Public Class Form1
         Try
             ' An index greater than the item count throws and shows the message; nothing is
             ' inserted.
-            ListBox1.Items.Insert(Convert.ToInt32(NumericUpDown1.Value), (TextBox3.Text))
+            ListBox1.Items.Insert(NumericUpDown1.Value, TextBox3.Text)
             Application.DoEvents()
             OpenFileDialog4.FileName = ""
             ' Only the sound effect is cleared; all other fields carry over into the next line.
@@ -484,48 +484,48 @@ Partial Public Class Form1
         Try
             ' Example: position 5 with answers 1 and 3 checked gives the option at 5, SUB/END for
             ' answer 1 at 6 and 7, SUB/END for answer 3 at 8 and 9, and the counter ends at 10.
-            ListBox1.Items.Insert(Convert.ToInt32(NumericUpDown2.Value), (TextBox9.Text))
+            ListBox1.Items.Insert(NumericUpDown2.Value, TextBox9.Text)
             Application.DoEvents()
             If CheckBox3.Checked = True Then
                 NumericUpDown2.Value += 1
                 Application.DoEvents()
                 ' Each checked answer adds a "+#SUB#" line and a "+#END#" line right below the
                 ' previous insert. A failure partway leaves the lines already inserted in place.
-                ListBox1.Items.Insert(Convert.ToInt32(NumericUpDown2.Value), ("+#SUB#" & TextBox32.Text & ";"))
+                ListBox1.Items.Insert(NumericUpDown2.Value, "+#SUB#" & TextBox32.Text & ";")
                 Application.DoEvents()
                 NumericUpDown2.Value += 1
                 Application.DoEvents()
-                ListBox1.Items.Insert(Convert.ToInt32(NumericUpDown2.Value), ("+#END#" & TextBox32.Text & "#" & TextBox8.Text & ";"))
+                ListBox1.Items.Insert(NumericUpDown2.Value, "+#END#" & TextBox32.Text & "#" & TextBox8.Text & ";")
             End If
             Application.DoEvents()
             If CheckBox4.Checked = True Then
                 NumericUpDown2.Value += 1
                 Application.DoEvents()
-                ListBox1.Items.Insert(Convert.ToInt32(NumericUpDown2.Value), ("+#SUB#" & TextBox33.Text & ";"))
+                ListBox1.Items.Insert(NumericUpDown2.Value, "+#SUB#" & TextBox33.Text & ";")
                 Application.DoEvents()
                 NumericUpDown2.Value += 1
                 Application.DoEvents()
-                ListBox1.Items.Insert(Convert.ToInt32(NumericUpDown2.Value), ("+#END#" & TextBox33.Text & "#" & TextBox10.Text & ";"))
+                ListBox1.Items.Insert(NumericUpDown2.Value, "+#END#" & TextBox33.Text & "#" & TextBox10.Text & ";")
             End If
             Application.DoEvents()
             If CheckBox5.Checked = True Then
                 NumericUpDown2.Value += 1
                 Application.DoEvents()
-                ListBox1.Items.Insert(Convert.ToInt32(NumericUpDown2.Value), ("+#SUB#" & TextBox34.Text & ";"))
+                ListBox1.Items.Insert(NumericUpDown2.Value, "+#SUB#" & TextBox34.Text & ";")
                 Application.DoEvents()
                 NumericUpDown2.Value += 1
                 Application.DoEvents()
-                ListBox1.Items.Insert(Convert.ToInt32(NumericUpDown2.Value), ("+#END#" & TextBox34.Text & "#" & TextBox12.Text & ";"))
+                ListBox1.Items.Insert(NumericUpDown2.Value, "+#END#" & TextBox34.Text & "#" & TextBox12.Text & ";")
             End If
             Application.DoEvents()
             If CheckBox6.Checked = True Then
                 NumericUpDown2.Value += 1
                 Application.DoEvents()
-                ListBox1.Items.Insert(Convert.ToInt32(NumericUpDown2.Value), ("+#SUB#" & TextBox35.Text & ";"))
+                ListBox1.Items.Insert(NumericUpDown2.Value, "+#SUB#" & TextBox35.Text & ";")
                 Application.DoEvents()
                 NumericUpDown2.Value += 1
                 Application.DoEvents()
-                ListBox1.Items.Insert(Convert.ToInt32(NumericUpDown2.Value), ("+#END#" & TextBox35.Text & "#" & TextBox14.Text & ";"))
+                ListBox1.Items.Insert(NumericUpDown2.Value, "+#END#" & TextBox35.Text & "#" & TextBox14.Text & ";")
             End If
             Application.DoEvents()
             NumericUpDown2.Value += 1
