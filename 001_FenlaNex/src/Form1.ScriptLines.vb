@@ -145,12 +145,11 @@ Partial Public Class Form1
 
    Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
 
-       ' Color.Black.ToArgb is alpha 255 with zero RGB, 0xFF000000, which as a signed Integer is
-       ' -16777216, the same value written into the panel below.
+       ' The answer colour and its panel below both go back to opaque black.
        DIM_OPTION_ED_antwort_4_farbe = Color.Black.ToArgb
        Application.DoEvents()
 
-       Panel8.BackColor = Color.FromArgb(-16777216)
+       Panel8.BackColor = Color.Black
 
        R_Option()
 
@@ -160,7 +159,7 @@ Partial Public Class Form1
        DIM_OPTION_ED_antwort_3_farbe = Color.Black.ToArgb
        Application.DoEvents()
 
-       Panel7.BackColor = Color.FromArgb(-16777216)
+       Panel7.BackColor = Color.Black
 
        R_Option()
 
@@ -171,7 +170,7 @@ Partial Public Class Form1
        DIM_OPTION_ED_antwort_2_farbe = Color.Black.ToArgb
        Application.DoEvents()
 
-       Panel6.BackColor = Color.FromArgb(-16777216)
+       Panel6.BackColor = Color.Black
 
        R_Option()
 
@@ -182,7 +181,7 @@ Partial Public Class Form1
        DIM_OPTION_ED_antwort_1_farbe = Color.Black.ToArgb
        Application.DoEvents()
 
-       Panel5.BackColor = Color.FromArgb(-16777216)
+       Panel5.BackColor = Color.Black
 
        R_Option()
 
@@ -193,7 +192,7 @@ Partial Public Class Form1
        DIM_OPTION_ED_dialogtextfarbe = Color.Black.ToArgb
        Application.DoEvents()
 
-       Panel4.BackColor = Color.FromArgb(-16777216)
+       Panel4.BackColor = Color.Black
 
        R_Option()
 
@@ -204,7 +203,7 @@ Partial Public Class Form1
        DIM_OPTION_ED_namensfeldfarbe = Color.Black.ToArgb
        Application.DoEvents()
 
-       Panel3.BackColor = Color.FromArgb(-16777216)
+       Panel3.BackColor = Color.Black
 
        R_Option()
 
@@ -437,8 +436,7 @@ Partial Public Class Form1
        TextBox31.Text = DIM_DESIGN_ED_nextbutton_farbe
        TextBox17.Text = DIM_DESIGN_ED_nextbutton_text
 
-       ' The colour is held as its ARGB integer. The default "-1" from Button27 is 0xFFFFFFFF,
-       ' opaque white.
+       ' The colour is held as its ARGB integer, -1 for the opaque white that Button27 sets.
        NXButton.ForeColor = Color.FromArgb(DIM_DESIGN_ED_nextbutton_farbe)
        Panel10.BackColor = Color.FromArgb(DIM_DESIGN_ED_nextbutton_farbe)
        NXButton.Text = DIM_DESIGN_ED_nextbutton_text
@@ -558,9 +556,9 @@ Partial Public Class Form1
 
    Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
        DIM_DESIGN_ED_nextbutton = "UI_BUTTON_GRAY_T75.png"
-       ' Resets to the stock button image, the text "Weiter" and colour -1, opaque white.
+       ' Resets to the stock button image, the text "Weiter" and opaque white.
        DIM_DESIGN_ED_nextbutton_text = "Weiter"
-       DIM_DESIGN_ED_nextbutton_farbe = "-1"
+       DIM_DESIGN_ED_nextbutton_farbe = Color.White.ToArgb
        Application.DoEvents()
        R_Design()
    End Sub

@@ -156,13 +156,12 @@ Partial Public Class Form1
     Dim DIM_DIALOG_d_or_i As String = "D"
     Dim DIM_DIALOG_ED_namensfeld As String
     ''' <summary>
-    ''' The string converts implicitly to -16777216, which equals Color.Black.ToArgb (alpha 255, RGB
-    ''' 0). This is the same value Button9 restores.
+    ''' Opaque black, -16777216 as a signed ARGB Integer. This is the same value Button9 restores.
     ''' </summary>
-    Dim DIM_DIALOG_ED_namensfeldfarbe As Integer = "-16777216"
+    Dim DIM_DIALOG_ED_namensfeldfarbe As Integer = Color.Black.ToArgb
     Dim DIM_DIALOG_ED_dialogtext As String
     Dim DIM_DIALOG_ED_dialogtext_converted As String
-    Dim DIM_DIALOG_ED_dialogtextfarbe As Integer = "-16777216"
+    Dim DIM_DIALOG_ED_dialogtextfarbe As Integer = Color.Black.ToArgb
     Dim DIM_DIALOG_ED_soundeffekt As String
     Dim DIM_DIALOG_ED_hintergrundmusik As String
     Dim DIM_DIALOG_ED_hintergrundbild As String
@@ -447,10 +446,10 @@ Partial Public Class Form1
 #End Region
 #Region "Option Designer"
     Dim DIM_OPTION_ED_namensfeld As String
-    Dim DIM_OPTION_ED_namensfeldfarbe As Integer = "-16777216"
+    Dim DIM_OPTION_ED_namensfeldfarbe As Integer = Color.Black.ToArgb
     Dim DIM_OPTION_ED_dialogtext As String
     Dim DIM_OPTION_ED_dialogtext_converted As String
-    Dim DIM_OPTION_ED_dialogtextfarbe As Integer = "-16777216"
+    Dim DIM_OPTION_ED_dialogtextfarbe As Integer = Color.Black.ToArgb
     Dim DIM_OPTION_ED_soundeffekt As String
     Dim DIM_OPTION_ED_hintergrundmusik As String
     Dim DIM_OPTION_ED_hintergrundbild As String
@@ -461,22 +460,22 @@ Partial Public Class Form1
     Dim DIM_OPTION_ED_antwort_1_anzeigetext As String
     Dim DIM_OPTION_ED_antwort_1_ziellabel As String
     Dim DIM_OPTION_ED_zielsub_1 As String
-    Dim DIM_OPTION_ED_antwort_1_farbe As Integer = "-16777216"
+    Dim DIM_OPTION_ED_antwort_1_farbe As Integer = Color.Black.ToArgb
 
     Dim DIM_OPTION_ED_antwort_2_anzeigetext As String
     Dim DIM_OPTION_ED_antwort_2_ziellabel As String
     Dim DIM_OPTION_ED_zielsub_2 As String
-    Dim DIM_OPTION_ED_antwort_2_farbe As Integer = "-16777216"
+    Dim DIM_OPTION_ED_antwort_2_farbe As Integer = Color.Black.ToArgb
 
     Dim DIM_OPTION_ED_antwort_3_anzeigetext As String
     Dim DIM_OPTION_ED_antwort_3_ziellabel As String
     Dim DIM_OPTION_ED_zielsub_3 As String
-    Dim DIM_OPTION_ED_antwort_3_farbe As Integer = "-16777216"
+    Dim DIM_OPTION_ED_antwort_3_farbe As Integer = Color.Black.ToArgb
 
     Dim DIM_OPTION_ED_antwort_4_anzeigetext As String
     Dim DIM_OPTION_ED_antwort_4_ziellabel As String
     Dim DIM_OPTION_ED_zielsub_4 As String
-    Dim DIM_OPTION_ED_antwort_4_farbe As Integer = "-16777216"
+    Dim DIM_OPTION_ED_antwort_4_farbe As Integer = Color.Black.ToArgb
     Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
         S_Option()
     End Sub
