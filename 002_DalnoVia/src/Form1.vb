@@ -9,7 +9,6 @@ Public Class Form1
     Dim IsAX2Run As Boolean
     Dim AGP, ALI, AGN, ASN As String
     Dim CharPos As Integer = 0
-    Dim DialogLabel_converter As String
     Dim config As String
     Dim eastereggboxcount As Integer = 0
     Dim AxWindowsMediaPlayer2URL As String
@@ -282,10 +281,9 @@ Public Class Form1
         DialogLabel.ForeColor = Color.FromArgb(READERline.Split("#")(3))
 
 
-        DialogLabel_converter = READERline.Split("#")(4)
         Application.DoEvents()
 
-        DialogLabel.Text = DialogLabel_converter.Replace("~", vbNewLine)
+        DialogLabel.Text = READERline.Split("#")(4).Replace("~", vbNewLine)
         Application.DoEvents()
 
         ' An empty label leaves that option hidden.
@@ -886,12 +884,11 @@ Public Class Form1
         copystart()
     End Sub
 
-    Private Function copystart()
+    Private Sub copystart()
         ' Overwrites any file of that name in the working directory, then starts it.
         My.Computer.FileSystem.WriteAllBytes("GarteVex - DiEngine CREATOR.exe", My.Resources.DalnoVia_CREATOR, False)
         Process.Start("GarteVex - DiEngine CREATOR.exe")
-        Return Nothing
-    End Function
+    End Sub
 
     Private Sub DBG_TIMER_1_Tick(sender As Object, e As EventArgs) Handles DBG_TIMER_1.Tick
         DBG_WERT_AKB.Text = AKB
