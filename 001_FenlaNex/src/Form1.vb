@@ -151,7 +151,7 @@ Partial Public Class Form1
     End Sub
 
 #End Region
-#Region "Dialogue Desinger"
+#Region "Dialogue Designer"
 
     Dim DIM_DIALOG_d_or_i As String = "D"
     Dim DIM_DIALOG_ED_namensfeld As String

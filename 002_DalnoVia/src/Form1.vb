@@ -727,7 +727,7 @@ Public Class Form1
             ' Items have the form "game | [script]" from LoadGames. The game name is the text
             ' before "|" minus its trailing space. All brackets and spaces are stripped from the
             ' script name, so script names containing spaces cannot be opened from here.
-            ALI = MListBox1.SelectedItem ' Game Line Indentifier
+            ALI = MListBox1.SelectedItem ' Game Line Identifier
             Application.DoEvents()
             AGN = ALI.Split("|")(0).Substring(0, ALI.Split("|")(0).Length - 1)
             ASN = ALI.Split("|")(1).Replace("[", "").Replace(" ", "").Replace("]", "")
